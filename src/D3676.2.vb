@@ -16,7 +16,7 @@ Partial Public Class D3676
     ''' for the whole life of this form.
     ''' </summary>
     Public ResistorValues3676 As New ResistorValuesform
-    Public Sequencing3676 As New Sequencingform
+    Friend Sequencing3676 As New Sequencingform
     Public AdvancedSettings3676 As New AdvancedSettingsForm
 
     ''' <summary>

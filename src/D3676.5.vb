@@ -143,18 +143,18 @@ Partial Class D3676
 
     Private Sub UpdateMeasuredValues()
 
-        FTDIsend("sS6ES1EsS6FQQQQQQQQQQRp")
+        DC590B.FTDIsend("sS6ES1EsS6FQQQQQQQQQQRp")
 
-        FTDIreceive(22)
+        DC590B.FTDIreceive(22)
 
         Dim msgResult As Integer
 
-        If strReadBuffer.Substring(0, 1) = Chr(88) Then ' if "X" is received from the dongle
+        If DC590B.strReadBuffer.Substring(0, 1) = Chr(88) Then ' if "X" is received from the dongle
 
             msgResult = MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End ' communications were lost, unexpectedly, to the target board.
 
-        ElseIf strReadBuffer.Substring(0, 1) = "N" Then
+        ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
 
             Dim strMissedRead As String = "LTC3676 is not ACKing I2C transactions"
             strMissedRead = strMissedRead & vbCrLf
@@ -167,26 +167,26 @@ Partial Class D3676
         Else
 
             ' convert counts to voltage and update measured Vout boxes.
-            VinActualBox.Text = CStr(System.Math.Round((CInt(Convert.ToByte(strReadBuffer.Substring(0, 2), 16) * 2) / 256) * 4.096, 2))
-            LDO1ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(2, 2), 16) / 256) * 4.096, 2))
-            LDO2ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(4, 2), 16) / 256) * 4.096, 2))
-            LDO3ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(6, 2), 16) / 256) * 4.096, 2))
-            LDO4ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(8, 2), 16) / 256) * 4.096, 2))
-            Buck1ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(10, 2), 16) / 256) * 4.096, 2))
-            Buck2ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(12, 2), 16) / 256) * 4.096, 2))
-            Buck3ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(14, 2), 16) / 256) * 4.096, 2))
-            Buck4ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(strReadBuffer.Substring(16, 2), 16) / 256) * 4.096, 2))
+            VinActualBox.Text = CStr(System.Math.Round((CInt(Convert.ToByte(DC590B.strReadBuffer.Substring(0, 2), 16) * 2) / 256) * 4.096, 2))
+            LDO1ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(2, 2), 16) / 256) * 4.096, 2))
+            LDO2ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(4, 2), 16) / 256) * 4.096, 2))
+            LDO3ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(6, 2), 16) / 256) * 4.096, 2))
+            LDO4ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(8, 2), 16) / 256) * 4.096, 2))
+            Buck1ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(10, 2), 16) / 256) * 4.096, 2))
+            Buck2ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(12, 2), 16) / 256) * 4.096, 2))
+            Buck3ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(14, 2), 16) / 256) * 4.096, 2))
+            Buck4ActualBox.Text = CStr(System.Math.Round((Convert.ToByte(DC590B.strReadBuffer.Substring(16, 2), 16) / 256) * 4.096, 2))
 
             If Sequencing3676.Visible = True Then
 
-                If strReadBuffer.Substring(18, 2) = Reg3676MSKPGDef Then
+                If DC590B.strReadBuffer.Substring(18, 2) = Reg3676MSKPGDef Then
                     Sequencing3676.PWRONTableActualTextBox.Text = "On"
                 Else
                     Sequencing3676.PWRONTableActualTextBox.Text = "Off"
 
                 End If
 
-                If strReadBuffer.Substring(20, 2) = Reg3676BUCK1 And ModeTextBox.Text = "Sequence Mode" Then ' backup check to see if sequence mode is completed.
+                If DC590B.strReadBuffer.Substring(20, 2) = Reg3676BUCK1 And ModeTextBox.Text = "Sequence Mode" Then ' backup check to see if sequence mode is completed.
 
                     ModeTextBox.Text = "Normal Mode"
                     Sequencing3676.ButtonSequenceMode.Checked = False
@@ -469,7 +469,7 @@ Partial Class D3676
         lpParameters = CStr(0)
         lpDirectory = CStr(0)
 
-        hInstance = ShellExecuteA(hwnd, lpVerb, lpFile, lpParameters, lpDirectory, 1)
+        hInstance = FTDIinterface.ShellExecuteA(hwnd, lpVerb, lpFile, lpParameters, lpDirectory, 1)
 
     End Sub
 
@@ -486,40 +486,40 @@ Partial Class D3676
     End Sub
 
     Private Sub ReadAllRegisters()
-        FTDIsend("sS78S01sS79Q")
-        FTDIsend("sS78S02sS79Q")
-        FTDIsend("sS78S03sS79Q")
-        FTDIsend("sS78S04sS79Q")
-        FTDIsend("sS78S05sS79Q")
-        FTDIsend("sS78S06sS79Q")
-        FTDIsend("sS78S07sS79Q")
-        FTDIsend("sS78S08sS79Q")
-        FTDIsend("sS78S09sS79Q")
-        FTDIsend("sS78S0AsS79Q")
-        FTDIsend("sS78S0BsS79Q")
-        FTDIsend("sS78S0CsS79Q")
-        FTDIsend("sS78S0DsS79Q")
-        FTDIsend("sS78S0EsS79Q")
-        FTDIsend("sS78S0FsS79Q")
-        FTDIsend("sS78S10sS79Q")
-        FTDIsend("sS78S11sS79Q")
-        FTDIsend("sS78S12sS79Q")
-        FTDIsend("sS78S13sS79Q")
-        FTDIsend("sS78S14sS79Q")
-        FTDIsend("sS78S15sS79Q")
-        FTDIsend("sS78S16sS79Q")
-        FTDIsend("sS78S17sS79Rp")
+        DC590B.FTDIsend("sS78S01sS79Q")
+        DC590B.FTDIsend("sS78S02sS79Q")
+        DC590B.FTDIsend("sS78S03sS79Q")
+        DC590B.FTDIsend("sS78S04sS79Q")
+        DC590B.FTDIsend("sS78S05sS79Q")
+        DC590B.FTDIsend("sS78S06sS79Q")
+        DC590B.FTDIsend("sS78S07sS79Q")
+        DC590B.FTDIsend("sS78S08sS79Q")
+        DC590B.FTDIsend("sS78S09sS79Q")
+        DC590B.FTDIsend("sS78S0AsS79Q")
+        DC590B.FTDIsend("sS78S0BsS79Q")
+        DC590B.FTDIsend("sS78S0CsS79Q")
+        DC590B.FTDIsend("sS78S0DsS79Q")
+        DC590B.FTDIsend("sS78S0EsS79Q")
+        DC590B.FTDIsend("sS78S0FsS79Q")
+        DC590B.FTDIsend("sS78S10sS79Q")
+        DC590B.FTDIsend("sS78S11sS79Q")
+        DC590B.FTDIsend("sS78S12sS79Q")
+        DC590B.FTDIsend("sS78S13sS79Q")
+        DC590B.FTDIsend("sS78S14sS79Q")
+        DC590B.FTDIsend("sS78S15sS79Q")
+        DC590B.FTDIsend("sS78S16sS79Q")
+        DC590B.FTDIsend("sS78S17sS79Rp")
 
-        FTDIreceive(46)
+        DC590B.FTDIreceive(46)
 
         Dim msgResult As Integer
 
-        If strReadBuffer.Substring(0, 1) = Chr(88) Then ' if "X" is received from the dongle
+        If DC590B.strReadBuffer.Substring(0, 1) = Chr(88) Then ' if "X" is received from the dongle
 
             msgResult = MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End ' communications were lost, unexpectedly, to the target board.
 
-        ElseIf strReadBuffer.Substring(0, 1) = "N" Then
+        ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
 
             Dim strMissedRead As String = "LTC3676 is not ACKing I2C transactions"
             strMissedRead = strMissedRead & vbCrLf
@@ -532,50 +532,50 @@ Partial Class D3676
         Else
 
 
-            BUCK1readBox.Text = strReadBuffer.Substring(0, 2)
-            BUCK2readBox.Text = strReadBuffer.Substring(2, 2)
-            BUCK3readBox.Text = strReadBuffer.Substring(4, 2)
-            BUCK4readBox.Text = strReadBuffer.Substring(6, 2)
-            LDOAreadBox.Text = strReadBuffer.Substring(8, 2)
-            LDOBreadBox.Text = strReadBuffer.Substring(10, 2)
-            SQD1readBox.Text = strReadBuffer.Substring(12, 2)
-            SQD2readBox.Text = strReadBuffer.Substring(14, 2)
-            CNTRLreadBox.Text = strReadBuffer.Substring(16, 2)
-            DVB1AreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(18, 2), 16) And CByte(&H1F), 16)
-            DVB1BreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(20, 2), 16) And CByte(&H1F), 16)
-            DVB2AreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(22, 2), 16) And CByte(&H1F), 16)
-            DVB2BreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(24, 2), 16) And CByte(&H1F), 16)
-            DVB3AreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(26, 2), 16) And CByte(&H1F), 16)
-            DVB3BreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(28, 2), 16) And CByte(&H1F), 16)
-            DVB4AreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(30, 2), 16) And CByte(&H1F), 16)
-            DVB4BreadBox.Text = Convert.ToString(Convert.ToByte(strReadBuffer.Substring(32, 2), 16) And CByte(&H1F), 16)
-            MSKIRQreadBox.Text = strReadBuffer.Substring(34, 2)
-            MSKPGreadBox.Text = strReadBuffer.Substring(36, 2)
-            USERreadBox.Text = strReadBuffer.Substring(38, 2)
+            BUCK1readBox.Text = DC590B.strReadBuffer.Substring(0, 2)
+            BUCK2readBox.Text = DC590B.strReadBuffer.Substring(2, 2)
+            BUCK3readBox.Text = DC590B.strReadBuffer.Substring(4, 2)
+            BUCK4readBox.Text = DC590B.strReadBuffer.Substring(6, 2)
+            LDOAreadBox.Text = DC590B.strReadBuffer.Substring(8, 2)
+            LDOBreadBox.Text = DC590B.strReadBuffer.Substring(10, 2)
+            SQD1readBox.Text = DC590B.strReadBuffer.Substring(12, 2)
+            SQD2readBox.Text = DC590B.strReadBuffer.Substring(14, 2)
+            CNTRLreadBox.Text = DC590B.strReadBuffer.Substring(16, 2)
+            DVB1AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(18, 2), 16) And CByte(&H1F), 16)
+            DVB1BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(20, 2), 16) And CByte(&H1F), 16)
+            DVB2AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(22, 2), 16) And CByte(&H1F), 16)
+            DVB2BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(24, 2), 16) And CByte(&H1F), 16)
+            DVB3AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(26, 2), 16) And CByte(&H1F), 16)
+            DVB3BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(28, 2), 16) And CByte(&H1F), 16)
+            DVB4AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(30, 2), 16) And CByte(&H1F), 16)
+            DVB4BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(32, 2), 16) And CByte(&H1F), 16)
+            MSKIRQreadBox.Text = DC590B.strReadBuffer.Substring(34, 2)
+            MSKPGreadBox.Text = DC590B.strReadBuffer.Substring(36, 2)
+            USERreadBox.Text = DC590B.strReadBuffer.Substring(38, 2)
 
-            IRQSTATBox.Text = strReadBuffer.Substring(40, 2)
-            PGSTATLBox.Text = strReadBuffer.Substring(42, 2)
-            PGSTATRTBox.Text = strReadBuffer.Substring(44, 2)
+            IRQSTATBox.Text = DC590B.strReadBuffer.Substring(40, 2)
+            PGSTATLBox.Text = DC590B.strReadBuffer.Substring(42, 2)
+            PGSTATRTBox.Text = DC590B.strReadBuffer.Substring(44, 2)
 
         End If
     End Sub
 
     Public Function TestFTDIStatus(ByVal size As Integer) As Integer
-        strReadBuffer = ""
+        DC590B.strReadBuffer = ""
         Dim msgResult As Integer
-        If FTDIreceive(CByte(size)) = "Read failed" Then
+        If DC590B.FTDIreceive(CByte(size)) = "Read failed" Then
             msgResult = MessageBox.Show("LTC3676 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TestFTDIStatus = -4
             Exit Function
-        ElseIf strReadBuffer.Length < size Then
+        ElseIf DC590B.strReadBuffer.Length < size Then
             msgResult = MessageBox.Show("Received insufficient bytes from target board!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TestFTDIStatus = -3
             Exit Function
-        ElseIf strReadBuffer.Substring(0, 1) = "X" Then ' if "X" (hex 0x58 or 88d) is received from the dongle
+        ElseIf DC590B.strReadBuffer.Substring(0, 1) = "X" Then ' if "X" (hex 0x58 or 88d) is received from the dongle
             msgResult = MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TestFTDIStatus = -2
             Exit Function
-        ElseIf strReadBuffer.Substring(0, 1) = "N" Then
+        ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
             Dim strMissedRead As String = "LTC3676 is not ACKing I2C transactions"
             strMissedRead = strMissedRead & vbCrLf
             strMissedRead = strMissedRead & vbCrLf
@@ -583,7 +583,7 @@ Partial Class D3676
             msgResult = MessageBox.Show(strMissedRead, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             TestFTDIStatus = -1
             Exit Function
-        ElseIf strReadBuffer.Substring(size - 1, 1) = Convert.ToChar(10) Then
+        ElseIf DC590B.strReadBuffer.Substring(size - 1, 1) = Convert.ToChar(10) Then
             TestFTDIStatus = size
             Exit Function
         End If

@@ -176,7 +176,7 @@ Partial Public Class D3676
 
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
         ' No poll is started while another USB transfer is in progress.
-        If FTDIbusy Then Exit Sub
+        If DC590B.FTDIbusy Then Exit Sub
         ' The timer is stopped for the duration of the pass and re-enabled only at the end. An
         ' exception in between leaves polling stopped.
         Timer1.Enabled = False
@@ -438,7 +438,7 @@ Partial Public Class D3676
     Private Sub SendBUCK1()
         ' The two hex digits after "S78S" are the register address (01 for BUCK1), and the box
         ' text is the data. Convert.ToString produces lowercase hex here.
-        FTDIsend("sS78S01S" & BUCK1writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S01S" & BUCK1writeBox.Text & "pZ")
         ' End terminates the whole application at once when the status check does not return 1.
         ' The other Send routines ignore the returned status.
         If TestFTDIStatus(1) <> 1 Then End
@@ -451,7 +451,7 @@ Partial Public Class D3676
     End Sub
     Private Sub SendBUCK2()
         ' BUCK2 is register 02. The registers follow in order through USER at &H14.
-        FTDIsend("sS78S02S" & BUCK2writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S02S" & BUCK2writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -461,7 +461,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendBUCK3()
-        FTDIsend("sS78S03S" & BUCK3writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S03S" & BUCK3writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendBUCK4()
-        FTDIsend("sS78S04S" & BUCK4writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S04S" & BUCK4writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendLDOA()
-        FTDIsend("sS78S05S" & LDOAwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S05S" & LDOAwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub LDOBwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LDOBwriteBox.TextChanged
@@ -490,7 +490,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendLDOB()
-        FTDIsend("sS78S06S" & LDOBwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S06S" & LDOBwriteBox.Text & "pZ")
         TestFTDIStatus(1)
 
     End Sub
@@ -501,7 +501,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendSQD1()
-        FTDIsend("sS78S07S" & SQD1writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S07S" & SQD1writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -511,7 +511,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendSQD2()
-        FTDIsend("sS78S08S" & SQD2writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S08S" & SQD2writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -521,7 +521,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendCNTRL()
-        FTDIsend("sS78S09S" & CNTRLwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S09S" & CNTRLwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -531,7 +531,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB1A()
-        FTDIsend("sS78S0AS" & DVB1AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S0AS" & DVB1AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub DVB1BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB1BwriteBox.TextChanged
@@ -540,7 +540,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB1B()
-        FTDIsend("sS78S0BS" & DVB1BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S0BS" & DVB1BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -550,7 +550,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB2A()
-        FTDIsend("sS78S0CS" & DVB2AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S0CS" & DVB2AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub DVB2BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
@@ -559,11 +559,11 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB2B()
-        FTDIsend("sS78S0DS" & DVB2BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S0DS" & DVB2BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
-    Private Sub DVB3AwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
+    Private Sub DVB3AwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB3AwriteBox.TextChanged
         If checkAutoUpdateCommand.Checked And Not Initing Then
             SendDVB3A()
         End If
@@ -572,66 +572,66 @@ Partial Public Class D3676
     ''' DVB3A is register &amp;H0E.
     ''' </summary>
     Private Sub SendDVB3A()
-        FTDIsend("sS78S0ES" & DVB3AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S0ES" & DVB3AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
-    Private Sub DVB3BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
+    Private Sub DVB3BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB3BwriteBox.TextChanged
         If checkAutoUpdateCommand.Checked And Not Initing Then
             SendDVB3B()
         End If
     End Sub
     Private Sub SendDVB3B()
-        FTDIsend("sS78S0FS" & DVB3BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S0FS" & DVB3BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
-    Private Sub DVB4AwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
+    Private Sub DVB4AwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB4AwriteBox.TextChanged
         If checkAutoUpdateCommand.Checked And Not Initing Then
             SendDVB4A()
         End If
     End Sub
     Private Sub SendDVB4A()
         ' DVB4A continues at register &H10, following &H0F for DVB3B.
-        FTDIsend("sS78S10S" & DVB4AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S10S" & DVB4AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
-    Private Sub DVB4BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
+    Private Sub DVB4BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB4BwriteBox.TextChanged
         If checkAutoUpdateCommand.Checked And Not Initing Then
             SendDVB4B()
         End If
     End Sub
     Private Sub SendDVB4B()
-        FTDIsend("sS78S11S" & DVB4BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S11S" & DVB4BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
-    Private Sub MSKIRQwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
+    Private Sub MSKIRQwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MSKIRQwriteBox.TextChanged
         If checkAutoUpdateCommand.Checked And Not Initing Then
             SendMSKIRQ()
         End If
     End Sub
     Private Sub SendMSKIRQ()
-        FTDIsend("sS78S12S" & MSKIRQwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S12S" & MSKIRQwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
-    Private Sub MSKPGwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
+    Private Sub MSKPGwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MSKPGwriteBox.TextChanged
         If checkAutoUpdateCommand.Checked And Not Initing Then
             SendMSKPG()
         End If
     End Sub
     Private Sub SendMSKPG()
-        FTDIsend("sS78S13S" & MSKPGwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S13S" & MSKPGwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
-    Private Sub USERwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
+    Private Sub USERwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles USERwriteBox.TextChanged
         If checkAutoUpdateCommand.Checked And Not Initing Then
             SendUSER()
         End If
     End Sub
     Private Sub SendUSER()
-        FTDIsend("sS78S14S" & USERwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS78S14S" & USERwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 #End Region
@@ -640,12 +640,12 @@ Partial Public Class D3676
     Private Sub CommandStoreCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandStoreCurrent.Click
 
         Dim s As Stream
-        Dim MyPersistentData As OBDEREN3676PersistentData = New OBDEREN3676PersistentData
+        Dim MyPersistentData As LTC3676PersistentData = New LTC3676PersistentData
         ' The relative file name resolves against the process's current directory. OpenOrCreate
         ' keeps an existing file and writes from its start.
-        s = New FileStream("OBDEREN3676Data.dat", FileMode.OpenOrCreate)
+        s = New FileStream("LTC3676Data.dat", FileMode.OpenOrCreate)
         ' BinaryFormatter writes the type identity along with the fields, so reading the file back
-        ' needs a compatible OBDEREN3676PersistentData type.
+        ' needs a compatible LTC3676PersistentData type.
         Dim formatter As BinaryFormatter = New BinaryFormatter
 
         ' Register values are stored as the hex text from the write boxes, not as parsed bytes.
@@ -697,7 +697,7 @@ Partial Public Class D3676
         ' The timer is stopped before the USB device is closed, so no tick tries to use it
         ' afterward.
         Timer1.Enabled = False
-        FTDIclose()
+        DC590B.FTDIclose()
     End Sub
 
 #End Region

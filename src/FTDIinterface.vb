@@ -175,7 +175,7 @@ Public Class FTDIinterface
         Dim ErrorCode As UInteger
         Dim RxBytes As UInteger = 0
         ' Timer counts seconds since midnight, so this deadline is one second from now.
-        Dim Tmr As Double = Timer + 1 'seconds
+        Dim Tmr As Double = DateAndTime.Timer + 1 'seconds
 
         FTDIbusy = True
 
@@ -187,7 +187,7 @@ Public Class FTDIinterface
         '++++++++++++++++++++++++++++++++++++++++
         'processing
 
-        Do While (Timer <= Tmr) And (BytesRequested <> 0) And (BytesRequested > RxBytes)
+        Do While (DateAndTime.Timer <= Tmr) And (BytesRequested <> 0) And (BytesRequested > RxBytes)
             'get content of read buffer
             ErrorCode = FT_GetQueueStatus(DeviceHandle, RxBytes)
 
@@ -197,7 +197,7 @@ Public Class FTDIinterface
         ' Fails if the one-second deadline passed or the last queue query returned an error. With
         ' BytesRequested = 0 the loop never runs, zero bytes are read and the result is "Read
         ' success".
-        If Timer > Tmr Or ErrorCode <> 0 Then
+        If DateAndTime.Timer > Tmr Or ErrorCode <> 0 Then
 
             FTDIbusy = False
             FTDIreceive = "Read failed"

@@ -266,7 +266,7 @@ Partial Public Class ResistorValuesform
   ''' This copies the applied fields, not the text boxes, so edits that were never applied are not
   ''' saved.
   ''' </summary>
-  Public Sub StoreCurrentResistorValues(ByVal SaveArray As D3676.OBDEREN3676PersistentData)
+  Public Sub StoreCurrentResistorValues(ByVal SaveArray As D3676.LTC3676PersistentData)
 
     SaveArray.RupB1 = RupB1
     SaveArray.RloB1 = RloB1

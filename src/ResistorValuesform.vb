@@ -153,9 +153,9 @@ Partial Public Class ResistorValuesform
         RupLDO1 = LoadArray.RupLDO1
         RloLDO1 = LoadArray.RloLDO1
         RupLDO2 = LoadArray.RupLDO2
-        RloLDO2 = LoadArray.RupLDO2
+        RloLDO2 = LoadArray.RloLDO2
         RupLDO4 = LoadArray.RupLDO4
-        RloLDO4 = LoadArray.RupLDO4
+        RloLDO4 = LoadArray.RloLDO4
 
         RupB1trnc = LoadArray.RupB1trnc
         RloB1trnc = LoadArray.RloB1trnc
