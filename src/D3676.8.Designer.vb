@@ -53,6 +53,7 @@ Partial Class D3676
         Me.checkAutoUpdateCommand.Name = "checkAutoUpdateCommand"
         Me.checkAutoUpdateCommand.Size = New System.Drawing.Size(76, 36)
         Me.checkAutoUpdateCommand.TabIndex = 402
+        Me.checkAutoUpdateCommand.Text = "Auto Update Enabled"
         Me.checkAutoUpdateCommand.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.checkAutoUpdateCommand.UseVisualStyleBackColor = False
         '
@@ -63,7 +64,7 @@ Partial Class D3676
         'commandStatusReadback
         '
         Me.commandStatusReadback.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.commandStatusReadback.Font = New System.Drawing.Font("Arial", 8.4!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.commandStatusReadback.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.commandStatusReadback.Location = New System.Drawing.Point(1138, 752)
         Me.commandStatusReadback.Name = "commandStatusReadback"
         Me.commandStatusReadback.Size = New System.Drawing.Size(76, 36)
@@ -100,6 +101,7 @@ Partial Class D3676
         Me.checkAutoUpdateStatus.Name = "checkAutoUpdateStatus"
         Me.checkAutoUpdateStatus.Size = New System.Drawing.Size(76, 36)
         Me.checkAutoUpdateStatus.TabIndex = 405
+        Me.checkAutoUpdateStatus.Text = "Auto Readback Enabled"
         Me.checkAutoUpdateStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.checkAutoUpdateStatus.UseVisualStyleBackColor = False
         '
@@ -140,7 +142,7 @@ Partial Class D3676
         'commandUpdatecommand
         '
         Me.commandUpdatecommand.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.commandUpdatecommand.Font = New System.Drawing.Font("Arial", 8.4!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.commandUpdatecommand.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.commandUpdatecommand.Location = New System.Drawing.Point(1138, 712)
         Me.commandUpdatecommand.Name = "commandUpdatecommand"
         Me.commandUpdatecommand.Size = New System.Drawing.Size(76, 36)
@@ -152,7 +154,7 @@ Partial Class D3676
         'cmdQSView
         '
         Me.cmdQSView.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.cmdQSView.Font = New System.Drawing.Font("Arial", 8.4!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdQSView.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdQSView.Location = New System.Drawing.Point(680, 520)
         Me.cmdQSView.Name = "cmdQSView"
         Me.cmdQSView.Size = New System.Drawing.Size(110, 42)

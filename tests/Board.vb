@@ -33,7 +33,13 @@ Friend Module Board
                              done.Set()
                          End Try
                      End Sub)
-            If Not done.Wait(120000) Then Throw New TimeoutException("The window's thread did not finish the steps")
+            If Not done.Wait(30000) Then
+                ' A dialog the test did not expect holds the thread: answer it, so later tests can run.
+                For Each shown As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                    shown.BeginInvoke(New Action(Sub() shown.DialogResult = DialogResult.Cancel))
+                Next
+                Throw New TimeoutException("The window's thread did not finish the steps")
+            End If
         End Using
         If failure IsNot Nothing Then failure.Throw()
     End Sub

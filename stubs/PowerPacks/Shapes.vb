@@ -14,6 +14,9 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Friend Overridable Sub Draw(ByVal g As Graphics)
         End Sub
+
+        Friend Overridable Sub Scale(ByVal factor As SizeF)
+        End Sub
     End Class
 
     Public Class LineShape
@@ -29,6 +32,13 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 g.DrawLine(p, X1, Y1, X2, Y2)
             End Using
         End Sub
+
+        Friend Overrides Sub Scale(ByVal factor As SizeF)
+            X1 = CInt(X1 * factor.Width)
+            X2 = CInt(X2 * factor.Width)
+            Y1 = CInt(Y1 * factor.Height)
+            Y2 = CInt(Y2 * factor.Height)
+        End Sub
     End Class
 
     ''' <summary>Declared by a form but never placed, so it has no members of its own.</summary>
@@ -40,6 +50,14 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Inherits Control
 
         Public ReadOnly Property Shapes As New List(Of Shape)
+
+        ' The shapes scale with the container when the form scales to its font.
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each s As Shape In Shapes
+                s.Scale(factor)
+            Next
+        End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
