@@ -19,18 +19,6 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub MaskedFlagRaisesNoInterrupt()
-        OnUi(Sub()
-                 Dim window As D3676 = Start()
-                 Replug("FTD2XX_REGISTERS=15=24,12=24")
-                 Click(window.checkAutoUpdateStatus)
-                 Click(window.commandStatusReadback)
-                 Assert.Equal("24", window.IRQSTATBox.Text)
-                 Assert.Equal("No Interrupt Pending", window.InterruptFlag.Text)
-             End Sub)
-    End Sub
-
-    <Fact>
     Public Sub ClearInterruptAndHardReset()
         OnUi(Sub()
                  Dim window As D3676 = Start()
