@@ -82,10 +82,7 @@ Friend Module Board
         For Each name As String In {"FTD2XX_NO_DEVICE", "FTD2XX_SILENT", "FTD2XX_REGISTERS", "FTD2XX_VOLTAGES"}
             Environment.SetEnvironmentVariable(name, Nothing)
         Next
-        For Each setting As String In Settings
-            Dim parts As String() = setting.Split({"="c}, 2)
-            Environment.SetEnvironmentVariable(parts(0), parts(1))
-        Next
+        SetDeviceSettings(Settings)
         LogFile = Path.Combine(Environment.CurrentDirectory, "device-" & Guid.NewGuid().ToString("N") & ".log")
         Environment.SetEnvironmentVariable("FTD2XX_LOG", LogFile)
         Window = Global.TellaLix.DemoBoards.DC1976AA.My.MyProject.Forms.D3676
@@ -96,11 +93,15 @@ Friend Module Board
 
     ''' <summary>Opens the device again, as after unplugging it, so new settings take effect.</summary>
     Public Sub Replug(ByVal ParamArray deviceSettings As String())
+        SetDeviceSettings(deviceSettings)
+        Window.DC590B.FTDIopenbyname("USB SERIAL CONTROLLER")
+    End Sub
+
+    Private Sub SetDeviceSettings(ByVal deviceSettings As String())
         For Each setting As String In deviceSettings
             Dim parts As String() = setting.Split({"="c}, 2)
             Environment.SetEnvironmentVariable(parts(0), parts(1))
         Next
-        Window.DC590B.FTDIopenbyname("USB SERIAL CONTROLLER")
     End Sub
 
     ''' <summary>Every string the program has written to the controller so far, in order.</summary>

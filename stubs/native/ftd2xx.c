@@ -34,6 +34,8 @@ static unsigned char voltages[11];
 static unsigned char pic_command, pic_data[64];
 static int pic_data_len, pic_read_pos;
 static int silent[256];
+/* the transaction: the device addressed, -1 before an address byte, -2 for none */
+static int target = -2, reading, first_byte;
 static char queue[65536];
 static size_t queue_len;
 static FILE *log_file;
@@ -124,6 +126,7 @@ unsigned int FT_OpenEx(const char *name, int flags, int *handle)
         silent[presets[i] & 0xFE] = 1;
     pic_command = 0;
     pic_data_len = pic_read_pos = 0;
+    target = -2;
     queue_len = 0;
     if (log_file)
         fclose(log_file);
@@ -144,8 +147,6 @@ unsigned int FT_Close(int handle)
 
 unsigned int FT_Write(int handle, const char *buffer, unsigned int size, unsigned int *written)
 {
-    /* target: the device addressed in this transaction, -1 before an address byte, -2 for none */
-    static int target = -2, reading, first_byte;
     size_t reply_start = queue_len;
     unsigned int i;
     char hex[3];
@@ -174,20 +175,21 @@ unsigned int FT_Write(int handle, const char *buffer, unsigned int size, unsigne
                         if (device == PIC && reading)
                             pic_read_pos = 0;
                     }
-                } else if (target == CHIP && !reading) {
-                    if (first_byte)
-                        pointer = b & 0x1F;
-                    else {
-                        write_chip(pointer, b);
-                        pointer = (pointer + 1) & 0x1F;
-                    }
-                    first_byte = 0;
-                } else if (target == PIC && !reading) {
-                    if (first_byte) {
-                        pic_command = b;
-                        pic_data_len = 0;
-                    } else if (pic_data_len < (int)sizeof pic_data) {
-                        pic_data[pic_data_len++] = b;
+                } else {
+                    if (target == CHIP && !reading) {
+                        if (first_byte)
+                            pointer = b & 0x1F;
+                        else {
+                            write_chip(pointer, b);
+                            pointer = (pointer + 1) & 0x1F;
+                        }
+                    } else if (target == PIC && !reading) {
+                        if (first_byte) {
+                            pic_command = b;
+                            pic_data_len = 0;
+                        } else if (pic_data_len < (int)sizeof pic_data) {
+                            pic_data[pic_data_len++] = b;
+                        }
                     }
                     first_byte = 0;
                 }
