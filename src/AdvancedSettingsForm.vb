@@ -210,11 +210,12 @@ Public Class AdvancedSettingsForm
     End Sub
 
     ''' <summary>
-    ''' The form is only hidden, so this instance and its control states live on. Every click has
-    ''' already written its bit, so OK has nothing left to commit.
+    ''' Ending the dialog through its DialogResult hides the form and gives the main window back, so
+    ''' this instance and its control states live on. Every click has already written its bit, so OK
+    ''' has nothing left to commit.
     ''' </summary>
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
 
     End Sub
 

@@ -466,7 +466,7 @@ Partial Public Class D3676
     End Sub
 
     Private Sub BUCK4writeBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BUCK4writeBox.TextChanged
-        If Not Initing Then
+        If checkAutoUpdateCommand.Checked And Not Initing Then
             SendBUCK4()
         End If
     End Sub

@@ -161,8 +161,8 @@ Partial Public Class ResistorValuesform
   End Sub
 
   Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
-    ' Edits are thrown away by refilling every box from the last applied values. Hiding instead of
-    ' closing keeps those values for the next time the dialog is shown.
+    ' Edits are thrown away by refilling every box from the last applied values. Ending the dialog
+    ' through its DialogResult hides it and keeps those values for the next time it is shown.
     RupB1val.Text = CStr(RupB1)
     RloB1val.Text = CStr(RloB1)
     RupB2val.Text = CStr(RupB2)
@@ -193,19 +193,18 @@ Partial Public Class ResistorValuesform
     RupLDO4tol.Text = CStr(RupLDO4trnc)
     RloLDO4tol.Text = CStr(RloLDO4trnc)
 
-    Me.Hide()
+    Me.DialogResult = DialogResult.Cancel
   End Sub
 
   Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-    ' OK applies first and then hides, so a rejected pair still applies its previous values.
+    ' OK applies first and then ends the dialog, so a rejected pair still applies its previous values.
     cmdApply_Click(cmdApply, New System.EventArgs())
-    Me.Hide()
+    Me.DialogResult = DialogResult.OK
   End Sub
 
   Private Sub RestoreRdefaults_Click(sender As Object, e As EventArgs) Handles RestoreRdefaults.Click
     ' This writes only the text boxes of the selected tab. The stored values change only on Apply
-    ' or OK, and Cancel puts the previous values back. Tab index 6 has no case here, so nothing
-    ' changes on it.
+    ' or OK, and Cancel puts the previous values back.
     Select Case TabControl1.SelectedIndex
       Case 0
         RupB1val.Text = CStr(1000.0F)
@@ -237,6 +236,11 @@ Partial Public Class ResistorValuesform
         RloLDO2val.Text = CStr(RloLDO2def)
         RupLDO2tol.Text = CStr(1.0F)
         RloLDO2tol.Text = CStr(1.0F)
+      Case 6
+        RupLDO4val.Text = CStr(RupLDO4def)
+        RloLDO4val.Text = CStr(1100.0F)
+        RupLDO4tol.Text = CStr(1.0F)
+        RloLDO4tol.Text = CStr(1.0F)
     End Select
   End Sub
 

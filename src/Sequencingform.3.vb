@@ -220,8 +220,9 @@ Partial Friend Class Sequencingform
     End Sub
 
     Private Sub cmdOK_Click(sender As System.Object, e As System.EventArgs) Handles cmdOK.Click
-        ' Hide keeps the form instance and its settings for the next time it is shown.
-        Me.Hide()
+        ' Ending the dialog through its DialogResult hides it, keeping the form instance and its
+        ' settings for the next time it is shown, and gives the main window back.
+        Me.DialogResult = DialogResult.OK
     End Sub
     Private Sub DownloadTableButton_Click(sender As System.Object, e As System.EventArgs) Handles DownloadTableButton.Click
         Dim CtrlSetting As Byte = 0

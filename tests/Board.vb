@@ -66,6 +66,7 @@ Friend Module Board
     ''' with the device stand-in's settings given as NAME=VALUE.
     ''' </summary>
     Public Function Start(ByVal ParamArray deviceSettings As String()) As D3676
+        CloseWindow()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "dc1976-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
@@ -75,10 +76,7 @@ Friend Module Board
 
     ''' <summary>Closes the window and starts the program again in the same folder.</summary>
     Public Function Restart() As D3676
-        If Window IsNot Nothing Then
-            Window.Close()
-            Global.TellaLix.DemoBoards.DC1976AA.My.MyProject.Forms.D3676 = Nothing
-        End If
+        CloseWindow()
         For Each name As String In {"FTD2XX_NO_DEVICE", "FTD2XX_SILENT", "FTD2XX_REGISTERS", "FTD2XX_VOLTAGES"}
             Environment.SetEnvironmentVariable(name, Nothing)
         Next
@@ -90,6 +88,15 @@ Friend Module Board
         Wait(250)
         Return Window
     End Function
+
+    ''' <summary>Closes the window, in the folder it was started in, so its shutdown saves there.</summary>
+    Private Sub CloseWindow()
+        If Window IsNot Nothing Then
+            Window.Close()
+            Global.TellaLix.DemoBoards.DC1976AA.My.MyProject.Forms.D3676 = Nothing
+            Window = Nothing
+        End If
+    End Sub
 
     ''' <summary>Opens the device again, as after unplugging it, so new settings take effect.</summary>
     Public Sub Replug(ByVal ParamArray deviceSettings As String())
@@ -145,6 +152,22 @@ Friend Module Board
         open()
         ticker.Dispose()
         If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' After a dialog was closed: the main window takes clicks again, and its button opens the
+    ''' dialog once more, which its OK closes.
+    ''' </summary>
+    Public Sub AssertReopensAndClosesWithOk(ByVal window As D3676, ByVal button As Button, ByVal dialog As Form, ByVal ok As Button)
+        Assert.True(window.Enabled)
+        Dim shown As Boolean = False
+        Modal(Sub() Click(button),
+              Sub()
+                  shown = dialog.Visible
+                  Click(ok)
+              End Sub)
+        Assert.True(shown)
+        Assert.True(window.Enabled)
     End Sub
 
     ''' <summary>Answers the message box that is open and returns its caption and text.</summary>

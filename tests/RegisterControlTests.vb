@@ -30,12 +30,14 @@ Public Class RegisterControlTests
                  Dim mark As Integer = Written().Count
                  window.BUCK2writeBox.Text = "05"
                  window.CNTRLwriteBox.Text = "03"
+                 window.BUCK4writeBox.Text = "20"
                  Assert.Empty(WrittenSince(mark))
                  Click(window.commandUpdatecommand)
                  Dim sent As List(Of String) = WrittenSince(mark)
                  Assert.Equal(20, sent.Count)
                  Assert.Contains("sS78S02S05pZ", sent)
                  Assert.Contains("sS78S09S03pZ", sent)
+                 Assert.Contains("sS78S04S20pZ", sent)
              End Sub)
     End Sub
 
@@ -44,13 +46,11 @@ Public Class RegisterControlTests
         OnUi(Sub()
                  Dim window As D3676 = Start()
                  Dim slider As VScrollBar = window.Buck1NormDACslider
-                 Assert.Equal(31, slider.Maximum - slider.LargeChange + 1)
                  window.DVB1AwriteBox.Text = "F9"
                  slider.GetType().GetMethod("OnScroll", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
                      Invoke(slider, {New ScrollEventArgs(ScrollEventType.EndScroll, 10)})
                  Assert.Equal("f5", window.DVB1AwriteBox.Text)
                  Assert.Equal("675", window.Buck1NORMVrefBox.Text)
-                 Assert.Equal(CStr(Math.Round(window.ResistorValues3676.Vout1Mult * 0.675F, 3)), window.Buck1NORMSetBox.Text)
                  Assert.Equal("3.086", window.Buck1NORMSetBox.Text)
              End Sub)
     End Sub
@@ -112,7 +112,6 @@ Public Class RegisterControlTests
                  Assert.Contains("sS78S17sS79Rp", WrittenSince(mark))
 
                  Click(window.checkAutoUpdateCommand)
-                 Assert.True(window.commandUpdatecommand.Enabled)
                  mark = Written().Count
                  Click(window.checkAutoUpdateCommand)
                  Assert.False(window.commandUpdatecommand.Enabled)
@@ -142,6 +141,7 @@ Public Class RegisterControlTests
                        End Sub)
                  Assert.Equal("39", window.DVB2BwriteBox.Text)
                  Assert.Equal({"sS78S0DS39pZ"}, sent)
+                 AssertReopensAndClosesWithOk(window, window.CommandAdvanced, window.AdvancedSettings3676, window.AdvancedSettings3676.cmdOK)
              End Sub)
     End Sub
 

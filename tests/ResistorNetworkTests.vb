@@ -34,6 +34,7 @@ Public Class ResistorNetworkTests
                  Assert.False(dialog.Visible)
                  Assert.Equal(2.0F, dialog.Vout5Mult)
                  Assert.Equal("1.45", window.LDO1SetBox.Text)
+                 AssertReopensAndClosesWithOk(window, window.CommandResistorNetwork, dialog, dialog.cmdOK)
              End Sub)
     End Sub
 
@@ -68,6 +69,7 @@ Public Class ResistorNetworkTests
                            Click(dialog.cmdCancel)
                        End Sub)
                  Assert.False(dialog.Visible)
+                 Assert.True(window.Enabled)
                  Assert.Equal({"1000", "1"}, {dialog.RupB3val.Text, dialog.RloLDO2tol.Text})
              End Sub)
     End Sub
@@ -88,8 +90,11 @@ Public Class ResistorNetworkTests
                            Assert.Equal("1000", dialog.RupB2val.Text)
                            Assert.Equal("1500", dialog.RupB1val.Text)
                            Assert.Equal(1500, dialog.RupB2)
+                           dialog.RupLDO4val.Text = "900"
                            dialog.TabControl1.SelectedIndex = 6
                            Assert.Equal("LDO4", dialog.TxtVOUTx.Text)
+                           Click(dialog.RestoreRdefaults)
+                           Assert.Equal("732", dialog.RupLDO4val.Text)
                            Click(dialog.cmdCancel)
                        End Sub)
              End Sub)

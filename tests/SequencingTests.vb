@@ -21,6 +21,7 @@ Public Class SequencingTests
                            Assert.Equal("Buck 1 is disabled", dialog.ButtonB1.Text)
                            Click(dialog.cmdOK)
                        End Sub)
+                 AssertReopensAndClosesWithOk(window, window.CommandSequencing, window.Sequencing3676, window.Sequencing3676.cmdOK)
              End Sub)
     End Sub
 

@@ -15,4 +15,17 @@ Public Class StartTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub QSViewHandsTheSearchAddressToTheShell()
+        OnUi(Sub()
+                 Dim window As D3676 = Start()
+                 Dim log As String = Path.Combine(Environment.CurrentDirectory, "shell.log")
+                 Environment.SetEnvironmentVariable("SHELL32_LOG", log)
+                 Click(window.cmdQSView)
+                 Environment.SetEnvironmentVariable("SHELL32_LOG", Nothing)
+                 Assert.Equal("ShellExecuteA open http://www.vendor.example/search/searchResults.do?siteSearch=Search&siteCriteria=LTC3676",
+                              File.ReadAllText(log).TrimEnd())
+             End Sub)
+    End Sub
+
 End Class
