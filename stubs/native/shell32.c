@@ -11,14 +11,16 @@ unsigned int ShellExecuteA(int window, const char *operation, const char *file, 
 {
     const char *log_name = getenv("SHELL32_LOG");
     FILE *log_file = log_name ? fopen(log_name, "a") : NULL;
+    char line[4096];
     (void)window;
     (void)parameters;
     (void)directory;
     (void)show;
-    printf("ShellExecuteA %s %s\n", operation ? operation : "", file ? file : "");
+    snprintf(line, sizeof line, "ShellExecuteA %s %s\n", operation ? operation : "", file ? file : "");
+    fputs(line, stdout);
     fflush(stdout);
     if (log_file) {
-        fprintf(log_file, "ShellExecuteA %s %s\n", operation ? operation : "", file ? file : "");
+        fputs(line, log_file);
         fclose(log_file);
     }
     return 33;
