@@ -10,6 +10,7 @@ Partial Class D3676
         LDOBwriteBox.Text = "00"
         SQD1writeBox.Text = "00"
         SQD2writeBox.Text = "00"
+        CNTRLwriteBox.Text = "00"
         DVB1AwriteBox.Text = "19"
         DVB1BwriteBox.Text = "19"
         DVB2AwriteBox.Text = "19"
@@ -63,14 +64,14 @@ Partial Class D3676
         If System.IO.File.Exists("LTC3676Data.dat") Then
 
             Dim Data As New LTC3676PersistentData()
-            Dim BinaryStream As System.IO.Stream
-            BinaryStream = New System.IO.FileStream("LTC3676Data.dat", IO.FileMode.Open)
+            Using BinaryStream As System.IO.Stream = New System.IO.FileStream("LTC3676Data.dat", IO.FileMode.Open)
 
-            Dim BinaryParser As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+                Dim BinaryParser As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
 
-            Data = CType(BinaryParser.Deserialize(BinaryStream), LTC3676PersistentData)
+                Data = CType(BinaryParser.Deserialize(BinaryStream), LTC3676PersistentData)
 
-            BinaryStream.Close()
+                BinaryStream.Close()
+            End Using
 
             BUCK1writeBox.Text = Data.BUCK1regval
             BUCK2writeBox.Text = Data.BUCK2regval

@@ -130,16 +130,17 @@ Public Class FTDIinterface
         'step two, set the characteristics
         '++++++++++++++++++++++++++++++++++++++++
 
-        FT_SetBaudRate(DeviceHandle, 115200)
-        FT_SetDataCharacteristics(DeviceHandle, FT_BITS_8, FT_STOP_BITS_1, FT_PARITY_NONE)
+        ErrorCode = FT_SetBaudRate(DeviceHandle, 115200)
+        ErrorCode = ErrorCode Or FT_SetDataCharacteristics(DeviceHandle, FT_BITS_8, FT_STOP_BITS_1, FT_PARITY_NONE)
 
-        FT_SetFlowControl(DeviceHandle, FT_FLOW_NONE, 0, 0)
+        ErrorCode = ErrorCode Or FT_SetFlowControl(DeviceHandle, FT_FLOW_NONE, 0, 0)
         ' D2XX timeouts are in milliseconds, so 1000 gives one second for reads and writes.
-        ErrorCode = FT_SetTimeouts(DeviceHandle, Read_Timeout, Write_Timeout)
+        ErrorCode = ErrorCode Or FT_SetTimeouts(DeviceHandle, Read_Timeout, Write_Timeout)
 
         If ErrorCode <> FT_OK Then
 
-            FTDIopenbyname = "Open Failed"
+            FT_Close(DeviceHandle)
+            FTDIopenbyname = "Open failed"
             Exit Function
 
         End If
@@ -174,8 +175,8 @@ Public Class FTDIinterface
 
         Dim ErrorCode As UInteger
         Dim RxBytes As UInteger = 0
-        ' Timer counts seconds since midnight, so this deadline is one second from now.
-        Dim Tmr As Double = DateAndTime.Timer + 1 'seconds
+        ' The one-second deadline is measured from now, on a clock that does not wrap at midnight.
+        Dim Tmr As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
 
         FTDIbusy = True
 
@@ -187,7 +188,7 @@ Public Class FTDIinterface
         '++++++++++++++++++++++++++++++++++++++++
         'processing
 
-        Do While (DateAndTime.Timer <= Tmr) And (BytesRequested <> 0) And (BytesRequested > RxBytes)
+        Do While (Tmr.Elapsed.TotalSeconds <= 1) And (BytesRequested <> 0) And (BytesRequested > RxBytes)
             'get content of read buffer
             ErrorCode = FT_GetQueueStatus(DeviceHandle, RxBytes)
 
@@ -197,7 +198,7 @@ Public Class FTDIinterface
         ' Fails if the one-second deadline passed or the last queue query returned an error. With
         ' BytesRequested = 0 the loop never runs, zero bytes are read and the result is "Read
         ' success".
-        If DateAndTime.Timer > Tmr Or ErrorCode <> 0 Then
+        If Tmr.Elapsed.TotalSeconds > 1 Or ErrorCode <> 0 Then
 
             FTDIbusy = False
             FTDIreceive = "Read failed"
@@ -213,7 +214,7 @@ Public Class FTDIinterface
         End If
 
         FTDIbusy = False
-        FTDIreceive = "Read success"
+        If ErrorCode <> FT_OK Then FTDIreceive = "Read failed" Else FTDIreceive = "Read success"
 
 
     End Function

@@ -28,21 +28,22 @@ Partial Public Class ResistorValuesform
     RloLDO2 = CSng(RloLDO2val.Text)
     RupLDO4 = CSng(RupLDO4val.Text)
     RloLDO4 = CSng(RloLDO4val.Text)
-    ' Tolerance boxes go through no range check. Any value CSng accepts is stored.
-    RupB1trnc = CSng(RupB1tol.Text)
-    RloB1trnc = CSng(RloB1tol.Text)
-    RupB2trnc = CSng(RupB2tol.Text)
-    RloB2trnc = CSng(RloB2tol.Text)
-    RupB3trnc = CSng(RupB3tol.Text)
-    RloB3trnc = CSng(RloB3tol.Text)
-    RupB4trnc = CSng(RupB4tol.Text)
-    RloB4trnc = CSng(RloB4tol.Text)
-    RupLDO1trnc = CSng(RupLDO1tol.Text)
-    RloLDO1trnc = CSng(RloLDO1tol.Text)
-    RupLDO2trnc = CSng(RupLDO2tol.Text)
-    RloLDO2trnc = CSng(RloLDO2tol.Text)
-    RupLDO4trnc = CSng(RupLDO4tol.Text)
-    RloLDO4trnc = CSng(RloLDO4tol.Text)
+    ' Tolerance boxes go through no range check. Any value CSng accepts is stored, and a box that
+    ' is not a number is put back to the last applied tolerance.
+    If IsNumeric(RupB1tol.Text) Then RupB1trnc = CSng(RupB1tol.Text) Else RupB1tol.Text = CStr(RupB1trnc)
+    If IsNumeric(RloB1tol.Text) Then RloB1trnc = CSng(RloB1tol.Text) Else RloB1tol.Text = CStr(RloB1trnc)
+    If IsNumeric(RupB2tol.Text) Then RupB2trnc = CSng(RupB2tol.Text) Else RupB2tol.Text = CStr(RupB2trnc)
+    If IsNumeric(RloB2tol.Text) Then RloB2trnc = CSng(RloB2tol.Text) Else RloB2tol.Text = CStr(RloB2trnc)
+    If IsNumeric(RupB3tol.Text) Then RupB3trnc = CSng(RupB3tol.Text) Else RupB3tol.Text = CStr(RupB3trnc)
+    If IsNumeric(RloB3tol.Text) Then RloB3trnc = CSng(RloB3tol.Text) Else RloB3tol.Text = CStr(RloB3trnc)
+    If IsNumeric(RupB4tol.Text) Then RupB4trnc = CSng(RupB4tol.Text) Else RupB4tol.Text = CStr(RupB4trnc)
+    If IsNumeric(RloB4tol.Text) Then RloB4trnc = CSng(RloB4tol.Text) Else RloB4tol.Text = CStr(RloB4trnc)
+    If IsNumeric(RupLDO1tol.Text) Then RupLDO1trnc = CSng(RupLDO1tol.Text) Else RupLDO1tol.Text = CStr(RupLDO1trnc)
+    If IsNumeric(RloLDO1tol.Text) Then RloLDO1trnc = CSng(RloLDO1tol.Text) Else RloLDO1tol.Text = CStr(RloLDO1trnc)
+    If IsNumeric(RupLDO2tol.Text) Then RupLDO2trnc = CSng(RupLDO2tol.Text) Else RupLDO2tol.Text = CStr(RupLDO2trnc)
+    If IsNumeric(RloLDO2tol.Text) Then RloLDO2trnc = CSng(RloLDO2tol.Text) Else RloLDO2tol.Text = CStr(RloLDO2trnc)
+    If IsNumeric(RupLDO4tol.Text) Then RupLDO4trnc = CSng(RupLDO4tol.Text) Else RupLDO4tol.Text = CStr(RupLDO4trnc)
+    If IsNumeric(RloLDO4tol.Text) Then RloLDO4trnc = CSng(RloLDO4tol.Text) Else RloLDO4tol.Text = CStr(RloLDO4trnc)
 
 
     ' The output multiplier is Rup/Rlo + 1. For example, 1000/1100 gives about 1.909.
@@ -100,9 +101,9 @@ Partial Public Class ResistorValuesform
   Private Sub errorcheckresrange1()
     ' This rejects a pair when the multiplier (1 + Rup/Rlo) times 0.3625 exceeds 5, which means a
     ' multiplier above about 13.79. An Rlo of "0" with a positive Rup gives an infinite ratio in
-    ' Double, so that pair is rejected too. Text that is not numeric makes CDbl throw, and the
-    ' check never reaches the warning.
-    If (1 + CDbl(RupB1val.Text) / CDbl(RloB1val.Text)) * 0.75 < 0.4125F Or (1 + CDbl(RupB1val.Text) / CDbl(RloB1val.Text)) * 0.3625 > 5 Then
+    ' Double, so that pair is rejected too, and so is a pair with a box that is empty or not a
+    ' number.
+    If Not IsNumeric(RupB1val.Text) OrElse Not IsNumeric(RloB1val.Text) OrElse ((1 + CDbl(RupB1val.Text) / CDbl(RloB1val.Text)) * 0.75 < 0.4125F Or (1 + CDbl(RupB1val.Text) / CDbl(RloB1val.Text)) * 0.3625 > 5) Then
       MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator Buck 1", "Warning", MessageBoxButtons.OK)
       RupB1val.Text = CStr(RupB1)
       RloB1val.Text = CStr(RloB1)
@@ -110,7 +111,7 @@ Partial Public Class ResistorValuesform
   End Sub
 
   Private Sub errorcheckresrange2()
-    If (1 + CDbl(RupB2val.Text) / CDbl(RloB2val.Text)) * 0.75 < 0.4125F Or (1 + CDbl(RupB2val.Text) / CDbl(RloB2val.Text)) * 0.3625 > 5 Then
+    If Not IsNumeric(RupB2val.Text) OrElse Not IsNumeric(RloB2val.Text) OrElse ((1 + CDbl(RupB2val.Text) / CDbl(RloB2val.Text)) * 0.75 < 0.4125F Or (1 + CDbl(RupB2val.Text) / CDbl(RloB2val.Text)) * 0.3625 > 5) Then
       MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator Buck 2", "Warning", MessageBoxButtons.OK)
       RupB2val.Text = CStr(RupB2)
       RloB2val.Text = CStr(RloB2)
@@ -118,7 +119,7 @@ Partial Public Class ResistorValuesform
   End Sub
 
   Private Sub errorcheckresrange3()
-    If (1 + CDbl(RupB3val.Text) / CDbl(RloB3val.Text)) * 0.75 < 0.4125F Or (1 + CDbl(RupB3val.Text) / CDbl(RloB3val.Text)) * 0.3625 > 5 Then
+    If Not IsNumeric(RupB3val.Text) OrElse Not IsNumeric(RloB3val.Text) OrElse ((1 + CDbl(RupB3val.Text) / CDbl(RloB3val.Text)) * 0.75 < 0.4125F Or (1 + CDbl(RupB3val.Text) / CDbl(RloB3val.Text)) * 0.3625 > 5) Then
       MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator Buck 3", "Warning", MessageBoxButtons.OK)
       RupB3val.Text = CStr(RupB3)
       RloB3val.Text = CStr(RloB3)
@@ -127,7 +128,7 @@ Partial Public Class ResistorValuesform
 
   Private Sub errorcheckresrange4()
     ' Here both limits use 0.8. A multiplier above 6.25 or below about 0.516 is rejected.
-    If (1 + CDbl(RupB4val.Text) / CDbl(RloB4val.Text)) * 0.8 < 0.4125F Or (1 + CDbl(RupB4val.Text) / CDbl(RloB4val.Text)) * 0.8 > 5 Then
+    If Not IsNumeric(RupB4val.Text) OrElse Not IsNumeric(RloB4val.Text) OrElse ((1 + CDbl(RupB4val.Text) / CDbl(RloB4val.Text)) * 0.8 < 0.4125F Or (1 + CDbl(RupB4val.Text) / CDbl(RloB4val.Text)) * 0.8 > 5) Then
       MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator Buck-Boost", "Warning", MessageBoxButtons.OK)
       RupB4val.Text = CStr(RupB4)
       RloB4val.Text = CStr(RloB4)
@@ -137,7 +138,7 @@ Partial Public Class ResistorValuesform
   Private Sub errorcheckresrange5()
     ' With 0.8 on both sides, the lower test fails only when the multiplier is below 1, which
     ' needs a negative ratio. The upper test rejects a multiplier above 6.25.
-    If (1 + CDbl(RupLDO1val.Text) / CDbl(RloLDO1val.Text)) * 0.8 < 0.8F Or (1 + CDbl(RupLDO1val.Text) / CDbl(RloLDO1val.Text)) * 0.8 > 5 Then
+    If Not IsNumeric(RupLDO1val.Text) OrElse Not IsNumeric(RloLDO1val.Text) OrElse ((1 + CDbl(RupLDO1val.Text) / CDbl(RloLDO1val.Text)) * 0.8 < 0.8F Or (1 + CDbl(RupLDO1val.Text) / CDbl(RloLDO1val.Text)) * 0.8 > 5) Then
       MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator LDO1", "Warning", MessageBoxButtons.OK)
       RupLDO1val.Text = CStr(RupLDO1)
       RloLDO1val.Text = CStr(RloLDO1)
@@ -145,7 +146,7 @@ Partial Public Class ResistorValuesform
   End Sub
 
   Private Sub errorcheckresrange6()
-    If (1 + CDbl(RupLDO2val.Text) / CDbl(RloLDO2val.Text)) * 0.75 < 0.8F Or (1 + CDbl(RupLDO2val.Text) / CDbl(RloLDO2val.Text)) * 0.3625 > 5 Then
+    If Not IsNumeric(RupLDO2val.Text) OrElse Not IsNumeric(RloLDO2val.Text) OrElse ((1 + CDbl(RupLDO2val.Text) / CDbl(RloLDO2val.Text)) * 0.75 < 0.8F Or (1 + CDbl(RupLDO2val.Text) / CDbl(RloLDO2val.Text)) * 0.3625 > 5) Then
       MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator LDO2", "Warning", MessageBoxButtons.OK)
       RupLDO2val.Text = CStr(RupLDO2)
       RloLDO2val.Text = CStr(RloLDO2)
@@ -153,7 +154,7 @@ Partial Public Class ResistorValuesform
   End Sub
 
   Private Sub errorcheckresrange7()
-    If (1 + CDbl(RupLDO4val.Text) / CDbl(RloLDO4val.Text)) * 0.75 < 0.8F Or (1 + CDbl(RupLDO4val.Text) / CDbl(RloLDO4val.Text)) * 0.3625 > 5 Then
+    If Not IsNumeric(RupLDO4val.Text) OrElse Not IsNumeric(RloLDO4val.Text) OrElse ((1 + CDbl(RupLDO4val.Text) / CDbl(RloLDO4val.Text)) * 0.75 < 0.8F Or (1 + CDbl(RupLDO4val.Text) / CDbl(RloLDO4val.Text)) * 0.3625 > 5) Then
       MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator LDO4", "Warning", MessageBoxButtons.OK)
       RupLDO4val.Text = CStr(RupLDO4)
       RloLDO4val.Text = CStr(RloLDO4)

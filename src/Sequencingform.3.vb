@@ -117,7 +117,8 @@ Partial Friend Class Sequencingform
                 MessageBox.Show("Must be in 'Normal Mode' to enable 'Direct Mode'", "Warning",
                                     MessageBoxButtons.OK)
             End If
-        Else
+        ElseIf D3676.ModeTextBox.Text <> "Sequence Mode" Then
+            ' A refusal unchecks the button while sequence mode is on; then the mode stays as it is.
             D3676.ModeTextBox.Text = "Normal Mode"
             'disable SSEQM bit (CNTRL<5>)
             Commandbyte = (Convert.ToByte(D3676.CNTRLwriteBox.Text, 16) And &H7F And &HDF)
@@ -203,7 +204,8 @@ Partial Friend Class Sequencingform
                                     MessageBoxButtons.OK)
                 ButtonSequenceMode.Checked = False
             End If
-        Else
+        ElseIf D3676.ModeTextBox.Text <> "Direct Mode" Then
+            ' A refusal unchecks the button while direct mode is on; then the mode stays as it is.
             ' Auto update is turned back on only if entering sequence mode turned it off.
             If WriteAllmemory = True Then
                 D3676.checkAutoUpdateCommand.CheckState = CheckState.Checked

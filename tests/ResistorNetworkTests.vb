@@ -54,6 +54,16 @@ Public Class ResistorNetworkTests
                  Assert.Contains("operating range of regulator Buck 2", said)
                  Assert.Equal({"1000", "1100"}, {dialog.RupB2val.Text, dialog.RloB2val.Text})
                  Assert.Equal(1000.0F / 1100 + 1, dialog.Vout2Mult)
+
+                 Modal(Sub() Click(window.CommandResistorNetwork),
+                       Sub()
+                           dialog.RloLDO1val.Text = ""
+                           dialog.RupB3tol.Text = "x"
+                           Modal(Sub() Click(dialog.cmdOK), Sub() said = Answer(DialogResult.OK))
+                       End Sub)
+                 Assert.Contains("operating range of regulator LDO1", said)
+                 Assert.Equal({"316", "1"}, {dialog.RloLDO1val.Text, dialog.RupB3tol.Text})
+                 Assert.Equal(1.0F, dialog.RupB3trnc)
              End Sub)
     End Sub
 

@@ -37,6 +37,13 @@ Public Class SequencingTests
                  Assert.Equal("a0", window.CNTRLwriteBox.Text)
                  Assert.Equal({"sS6ES0BpZ", "sS6ES0FS80pZ"}, WrittenSince(mark))
 
+                 mark = Written().Count
+                 Dim refused As String = Nothing
+                 Modal(Sub() Click(dialog.ButtonSequenceMode), Sub() refused = Answer(DialogResult.OK))
+                 Assert.Contains("Must be in 'Normal Mode' to enable 'Sequence Mode'", refused)
+                 Assert.Equal("Direct Mode", window.ModeTextBox.Text)
+                 Assert.DoesNotContain("sS6ES0CpZ", WrittenSince(mark))
+
                  Click(dialog.dipswitchCheckBox1)
                  Assert.True(dialog.ButtonB2.Enabled)
                  mark = Written().Count
@@ -59,6 +66,7 @@ Public Class SequencingTests
                  Modal(Sub() Click(dialog.ButtonDirectMode), Sub() said = Answer(DialogResult.OK))
                  Assert.Contains("Must be in 'Normal Mode' to enable 'Direct Mode'", said)
                  Assert.False(dialog.ButtonDirectMode.Checked)
+                 Assert.Equal("Sequence Mode", window.ModeTextBox.Text)
              End Sub)
     End Sub
 
