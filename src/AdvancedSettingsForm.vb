@@ -95,7 +95,7 @@ Public Class AdvancedSettingsForm
     Public Const PGBUCK2FaultSetMask As Byte = &H2
     Const PGBUCK2FaultClearMask As Byte = &HFD
     Public Const PGBUCK1FaultSetMask As Byte = &H1
-    Const PGBUCK1FAultClearMask As Byte = &HFE
+    Const PGBUCK1FaultClearMask As Byte = &HFE
 
     ''' <summary>
     ''' Bit 6 of the CNTRL box. &amp;HBF = Not &amp;H40.
@@ -220,15 +220,15 @@ Public Class AdvancedSettingsForm
     End Sub
 
     ''' <summary>
-    ''' Toggles bit 5 of DVB1B. IRQOTWarningSetMask and IRQOTWarningClearMask hold &amp;H20 and
-    ''' &amp;HDF, the same values as the PGOOD slew masks.
+    ''' Toggles bit 5 of DVB1B: PGOODslewOFFmask sets it, so PGOOD is not forced low while the
+    ''' output slews, and PGOODslewONmask clears it.
     ''' </summary>
     Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
         Dim cregval As Byte
         ' Click fires only on user action, so loading in Shown cannot echo back into the boxes.
         ' The box is re-read on every click, so edits made in the main window in the meantime are
         ' kept.
-        If CheckBox1.Checked = True Then cregval = Convert.ToByte(D3676.DVB1BwriteBox.Text, 16) Or IRQOTWarningSetMask Else cregval = Convert.ToByte(D3676.DVB1BwriteBox.Text, 16) And IRQOTWarningClearMask
+        If CheckBox1.Checked = True Then cregval = Convert.ToByte(D3676.DVB1BwriteBox.Text, 16) Or PGOODslewOFFmask Else cregval = Convert.ToByte(D3676.DVB1BwriteBox.Text, 16) And PGOODslewONmask
         ' Pads to two hex digits. For example 10 becomes "0A", not "A", and 175 becomes "AF".
         If cregval < 16 Then D3676.DVB1BwriteBox.Text = "0" & Convert.ToString(cregval, 16).ToUpper Else D3676.DVB1BwriteBox.Text = Convert.ToString(cregval, 16).ToUpper
 
@@ -236,7 +236,7 @@ Public Class AdvancedSettingsForm
 
     Private Sub CheckBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
         Dim cregval As Byte
-        If CheckBox2.Checked = True Then cregval = Convert.ToByte(D3676.DVB2BwriteBox.Text, 16) Or IRQOTWarningSetMask Else cregval = Convert.ToByte(D3676.DVB2BwriteBox.Text, 16) And IRQOTWarningClearMask
+        If CheckBox2.Checked = True Then cregval = Convert.ToByte(D3676.DVB2BwriteBox.Text, 16) Or PGOODslewOFFmask Else cregval = Convert.ToByte(D3676.DVB2BwriteBox.Text, 16) And PGOODslewONmask
         If cregval < 16 Then D3676.DVB2BwriteBox.Text = "0" & Convert.ToString(cregval, 16).ToUpper Else D3676.DVB2BwriteBox.Text = Convert.ToString(cregval, 16).ToUpper
 
     End Sub
@@ -244,13 +244,13 @@ Public Class AdvancedSettingsForm
 
     Private Sub CheckBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.Click
         Dim cregval As Byte
-        If CheckBox3.Checked = True Then cregval = Convert.ToByte(D3676.DVB3BwriteBox.Text, 16) Or IRQOTWarningSetMask Else cregval = Convert.ToByte(D3676.DVB3BwriteBox.Text, 16) And IRQOTWarningClearMask
+        If CheckBox3.Checked = True Then cregval = Convert.ToByte(D3676.DVB3BwriteBox.Text, 16) Or PGOODslewOFFmask Else cregval = Convert.ToByte(D3676.DVB3BwriteBox.Text, 16) And PGOODslewONmask
         If cregval < 16 Then D3676.DVB3BwriteBox.Text = "0" & Convert.ToString(cregval, 16).ToUpper Else D3676.DVB3BwriteBox.Text = Convert.ToString(cregval, 16).ToUpper
     End Sub
 
     Private Sub CheckBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
         Dim cregval As Byte
-        If CheckBox4.Checked = True Then cregval = Convert.ToByte(D3676.DVB4BwriteBox.Text, 16) Or IRQOTWarningSetMask Else cregval = Convert.ToByte(D3676.DVB4BwriteBox.Text, 16) And IRQOTWarningClearMask
+        If CheckBox4.Checked = True Then cregval = Convert.ToByte(D3676.DVB4BwriteBox.Text, 16) Or PGOODslewOFFmask Else cregval = Convert.ToByte(D3676.DVB4BwriteBox.Text, 16) And PGOODslewONmask
         If cregval < 16 Then D3676.DVB4BwriteBox.Text = "0" & Convert.ToString(cregval, 16).ToUpper Else D3676.DVB4BwriteBox.Text = Convert.ToString(cregval, 16).ToUpper
     End Sub
 
@@ -450,7 +450,7 @@ Public Class AdvancedSettingsForm
 
     Private Sub CheckBox34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox34.Click
         Dim cregval As Byte
-        If CheckBox34.Checked = True Then cregval = Convert.ToByte(D3676.MSKPGwriteBox.Text, 16) Or PGBUCK1FaultSetMask Else cregval = Convert.ToByte(D3676.MSKPGwriteBox.Text, 16) And PGBUCK1FAultClearMask
+        If CheckBox34.Checked = True Then cregval = Convert.ToByte(D3676.MSKPGwriteBox.Text, 16) Or PGBUCK1FaultSetMask Else cregval = Convert.ToByte(D3676.MSKPGwriteBox.Text, 16) And PGBUCK1FaultClearMask
         If cregval < 16 Then D3676.MSKPGwriteBox.Text = "0" & Convert.ToString(cregval, 16).ToUpper Else D3676.MSKPGwriteBox.Text = Convert.ToString(cregval, 16).ToUpper
     End Sub
 

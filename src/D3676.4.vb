@@ -124,13 +124,13 @@ Partial Public Class D3676
         If (System.IO.File.Exists("LTC3676Data.dat") = True) Then
 
             Dim dataLoader As New LTC3676PersistentData
-            Using objMemoryStream As Stream = New FileStream("LTC3676Data.dat", FileMode.Open)
+            Using objFileStream As Stream = New FileStream("LTC3676Data.dat", FileMode.Open)
                 Dim objbinaryFormatter As New BinaryFormatter()
 
                 'Attempt loaded LTC3676 Data
-                dataLoader = CType(objbinaryFormatter.Deserialize(objMemoryStream), LTC3676PersistentData)
+                dataLoader = CType(objbinaryFormatter.Deserialize(objFileStream), LTC3676PersistentData)
                 OptStartupLoadStored.Checked = dataLoader.SaveConfig
-                objMemoryStream.Close() 'do not delete: file resource error
+                objFileStream.Close() 'do not delete: file resource error
             End Using
 
             If OptStartupLoadStored.Checked = True Then

@@ -180,14 +180,14 @@ Partial Class D3676
 
             If Sequencing3676.Visible = True Then
 
-                If DC590B.strReadBuffer.Substring(18, 2) = Reg3676MSKPGDef Then
+                If DC590B.strReadBuffer.Substring(18, 2) = "FF" Then
                     Sequencing3676.PWRONTableActualTextBox.Text = "On"
                 Else
                     Sequencing3676.PWRONTableActualTextBox.Text = "Off"
 
                 End If
 
-                If DC590B.strReadBuffer.Substring(20, 2) = Reg3676BUCK1 And ModeTextBox.Text = "Sequence Mode" Then ' backup check to see if sequence mode is completed.
+                If DC590B.strReadBuffer.Substring(20, 2) = "01" And ModeTextBox.Text = "Sequence Mode" Then ' backup check to see if sequence mode is completed.
 
                     ModeTextBox.Text = "Normal Mode"
                     Sequencing3676.ButtonSequenceMode.Checked = False

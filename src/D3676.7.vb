@@ -687,7 +687,7 @@ Partial Public Class D3676
 
     End Sub
 
-    Private Sub D3589_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub D3676_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' Saving runs first, while the register boxes and the other forms still exist.
         If OptShutdownStoreCurrent.Checked = True Then CommandStoreCurrent_Click(CommandStoreCurrent, New System.EventArgs())
         ' Created is checked so that only forms that were actually shown are closed.

@@ -117,7 +117,7 @@ Partial Public Class D3676
     Private Const DACmaxV As Single = 800.0F
     ''' <summary>
     ''' (800 - 412.5) / 12.5 = 31 steps, so the codes run from 0 to 31. That is exactly the five low
-    ''' bits that DACClearMask leaves free and YeOldeMask selects; a finer step or a wider range
+    ''' bits that DACClearMask leaves free and DACCodeMask selects; a finer step or a wider range
     ''' would need more than five bits.
     ''' </summary>
     Private Const DACstep As Single = 12.5F
@@ -190,6 +190,6 @@ Partial Public Class D3676
     ''' A Byte constant whose expression falls outside 0 to 255 fails to compile, so the
     ''' subtractions above are range-checked at build time.
     ''' </summary>
-    Private Const YeOldeMask As Byte = 31
+    Private Const DACCodeMask As Byte = 31
 
 End Class

@@ -304,6 +304,6 @@ Partial Public Class ResistorValuesform
     SaveArray.RloLDO4trnc = RloLDO4trnc
   End Sub
 
-  Public Sub ResistorValues3676_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+  Public Sub ResistorValuesform_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
   End Sub
 End Class

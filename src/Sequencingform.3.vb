@@ -513,7 +513,7 @@ Partial Friend Class Sequencingform
     Private Sub B3ThresholdTextBox_Leave(sender As Object, e As System.EventArgs) Handles B3ThresholdTextBox.Leave
         B3ThresholdTextBox.Text = B3ThresholdTextBox.Text.Replace("#", "0")
     End Sub
-    Private Sub BBThresholdTextBox_Leave(sender As Object, e As System.EventArgs) Handles B4ThresholdTextBox.Leave
+    Private Sub B4ThresholdTextBox_Leave(sender As Object, e As System.EventArgs) Handles B4ThresholdTextBox.Leave
         B4ThresholdTextBox.Text = B4ThresholdTextBox.Text.Replace("#", "0")
     End Sub
     Private Sub LDO2ThresholdTextBox_Leave(sender As Object, e As System.EventArgs) Handles LDO2ThresholdTextBox.Leave
