@@ -101,15 +101,15 @@ Partial Public Class D3676
 
         DC590B.FTDIsend("MX")
         'get PN
-        DC590B.FTDIsend("sSC1QRp")
+        DC590B.FTDIsend("sS" & GPIOReadAddr & "QRp")
         DC590B.FTDIreceive(4)
         If DC590B.strReadBuffer(0) <> "N" Then
             Data = System.Convert.ToByte(DC590B.strReadBuffer.Substring(2, 2), 16)
             Data = Data Or &H40 'set bit 6 because it doesn't get read
             If Data < 16 Then
-                DC590B.FTDIsend("sSC0S" & DC590B.strReadBuffer.Substring(0, 2) & "S0" & System.Convert.ToString(Data, 16) & "p")
+                DC590B.FTDIsend("sS" & GPIOWriteAddr & "S" & DC590B.strReadBuffer.Substring(0, 2) & "S0" & System.Convert.ToString(Data, 16) & "p")
             Else
-                DC590B.FTDIsend("sSC0S" & DC590B.strReadBuffer.Substring(0, 2) & "S" & System.Convert.ToString(Data, 16) & "p")
+                DC590B.FTDIsend("sS" & GPIOWriteAddr & "S" & DC590B.strReadBuffer.Substring(0, 2) & "S" & System.Convert.ToString(Data, 16) & "p")
             End If
         Else
             Linduino = True
@@ -144,7 +144,7 @@ Partial Public Class D3676
 
         End If
 
-        Timer1.Interval = 100
+        Timer1.Interval = TimerInterval
         Timer1.Enabled = True
 
     End Sub

@@ -2,26 +2,26 @@ Partial Class D3676
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
     Private Sub commandLoadDefaults_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles commandLoadDefaults.Click
-        BUCK1writeBox.Text = "00"
-        BUCK2writeBox.Text = "00"
-        BUCK3writeBox.Text = "00"
-        BUCK4writeBox.Text = "00"
-        LDOAwriteBox.Text = "00"
-        LDOBwriteBox.Text = "00"
-        SQD1writeBox.Text = "00"
-        SQD2writeBox.Text = "00"
-        CNTRLwriteBox.Text = "00"
-        DVB1AwriteBox.Text = "19"
-        DVB1BwriteBox.Text = "19"
-        DVB2AwriteBox.Text = "19"
-        DVB2BwriteBox.Text = "19"
-        DVB3AwriteBox.Text = "19"
-        DVB3BwriteBox.Text = "19"
-        DVB4AwriteBox.Text = "19"
-        DVB4BwriteBox.Text = "19"
-        MSKIRQwriteBox.Text = "00"
+        BUCK1writeBox.Text = Reg3676BUCK1Def
+        BUCK2writeBox.Text = Reg3676BUCK2Def
+        BUCK3writeBox.Text = Reg3676BUCK3Def
+        BUCK4writeBox.Text = Reg3676BUCK4Def
+        LDOAwriteBox.Text = Reg3676LDOADef
+        LDOBwriteBox.Text = Reg3676LDOBDef
+        SQD1writeBox.Text = Reg3676SQD1Def
+        SQD2writeBox.Text = Reg3676SQD2Def
+        CNTRLwriteBox.Text = Reg3676CNTRLDef
+        DVB1AwriteBox.Text = Reg3676DVB1ADef
+        DVB1BwriteBox.Text = Reg3676DVB1BDef
+        DVB2AwriteBox.Text = Reg3676DVB2ADef
+        DVB2BwriteBox.Text = Reg3676DVB2BDef
+        DVB3AwriteBox.Text = Reg3676DVB3ADef
+        DVB3BwriteBox.Text = Reg3676DVB3BDef
+        DVB4AwriteBox.Text = Reg3676DVB4ADef
+        DVB4BwriteBox.Text = Reg3676DVB4BDef
+        MSKIRQwriteBox.Text = Reg3676MSKIRQDef
         MSKPGwriteBox.Text = Reg3676MSKPGDef
-        USERwriteBox.Text = "00"
+        USERwriteBox.Text = Reg3676USERDef
 
         ResistorValues3676.LoadDefaultResistorValues()
 
@@ -144,7 +144,7 @@ Partial Class D3676
 
     Private Sub UpdateMeasuredValues()
 
-        DC590B.FTDIsend("sS6ES1EsS6FQQQQQQQQQQRp")
+        DC590B.FTDIsend("sS" & WritePICAddr & "S" & PICReadVoltage & "sS" & ReadPICAddr & "QQQQQQQQQQRp")
 
         DC590B.FTDIreceive(22)
 
@@ -487,29 +487,29 @@ Partial Class D3676
     End Sub
 
     Private Sub ReadAllRegisters()
-        DC590B.FTDIsend("sS78S01sS79Q")
-        DC590B.FTDIsend("sS78S02sS79Q")
-        DC590B.FTDIsend("sS78S03sS79Q")
-        DC590B.FTDIsend("sS78S04sS79Q")
-        DC590B.FTDIsend("sS78S05sS79Q")
-        DC590B.FTDIsend("sS78S06sS79Q")
-        DC590B.FTDIsend("sS78S07sS79Q")
-        DC590B.FTDIsend("sS78S08sS79Q")
-        DC590B.FTDIsend("sS78S09sS79Q")
-        DC590B.FTDIsend("sS78S0AsS79Q")
-        DC590B.FTDIsend("sS78S0BsS79Q")
-        DC590B.FTDIsend("sS78S0CsS79Q")
-        DC590B.FTDIsend("sS78S0DsS79Q")
-        DC590B.FTDIsend("sS78S0EsS79Q")
-        DC590B.FTDIsend("sS78S0FsS79Q")
-        DC590B.FTDIsend("sS78S10sS79Q")
-        DC590B.FTDIsend("sS78S11sS79Q")
-        DC590B.FTDIsend("sS78S12sS79Q")
-        DC590B.FTDIsend("sS78S13sS79Q")
-        DC590B.FTDIsend("sS78S14sS79Q")
-        DC590B.FTDIsend("sS78S15sS79Q")
-        DC590B.FTDIsend("sS78S16sS79Q")
-        DC590B.FTDIsend("sS78S17sS79Rp")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK1 & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK2 & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK3 & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK4 & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676LDOA & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676LDOB & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676SQD1 & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676SQD2 & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676CNTRL & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB1A & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB1B & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB2A & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB2B & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB3A & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB3B & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB4A & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB4B & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676MSKIRQ & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676MSKPG & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676USER & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676IRQSTAT & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676PGSTATL & "sS" & Read3676Addr & "Q")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676PGSTATRT & "sS" & Read3676Addr & "Rp")
 
         DC590B.FTDIreceive(46)
 
@@ -542,14 +542,14 @@ Partial Class D3676
             SQD1readBox.Text = DC590B.strReadBuffer.Substring(12, 2)
             SQD2readBox.Text = DC590B.strReadBuffer.Substring(14, 2)
             CNTRLreadBox.Text = DC590B.strReadBuffer.Substring(16, 2)
-            DVB1AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(18, 2), 16) And CByte(&H1F), 16)
-            DVB1BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(20, 2), 16) And CByte(&H1F), 16)
-            DVB2AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(22, 2), 16) And CByte(&H1F), 16)
-            DVB2BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(24, 2), 16) And CByte(&H1F), 16)
-            DVB3AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(26, 2), 16) And CByte(&H1F), 16)
-            DVB3BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(28, 2), 16) And CByte(&H1F), 16)
-            DVB4AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(30, 2), 16) And CByte(&H1F), 16)
-            DVB4BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(32, 2), 16) And CByte(&H1F), 16)
+            DVB1AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(18, 2), 16) And DACCodeMask, 16)
+            DVB1BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(20, 2), 16) And DACCodeMask, 16)
+            DVB2AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(22, 2), 16) And DACCodeMask, 16)
+            DVB2BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(24, 2), 16) And DACCodeMask, 16)
+            DVB3AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(26, 2), 16) And DACCodeMask, 16)
+            DVB3BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(28, 2), 16) And DACCodeMask, 16)
+            DVB4AreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(30, 2), 16) And DACCodeMask, 16)
+            DVB4BreadBox.Text = Convert.ToString(Convert.ToByte(DC590B.strReadBuffer.Substring(32, 2), 16) And DACCodeMask, 16)
             MSKIRQreadBox.Text = DC590B.strReadBuffer.Substring(34, 2)
             MSKPGreadBox.Text = DC590B.strReadBuffer.Substring(36, 2)
             USERreadBox.Text = DC590B.strReadBuffer.Substring(38, 2)

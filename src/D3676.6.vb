@@ -39,7 +39,7 @@ Partial Public Class D3676
         If Linduino = False Then
 
             DC590B.FTDIsend("MX")        'MUX_SDA1_SCL1
-            DC590B.FTDIsend("sSC1Rp")
+            DC590B.FTDIsend("sS" & GPIOReadAddr & "Rp")
             DC590B.FTDIreceive(2)
             ' The mux is switched back right after the two-character read, before the reply is
             ' parsed.
@@ -74,7 +74,7 @@ Partial Public Class D3676
     Private Sub comClearInterrupt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles comClearInterrupt.Click
 
         'Clear All FAULT and STATUS REGISTER
-        DC590B.FTDIsend("sS78S1FS00p")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676CLIRQ & "S00p")
         ' Polling right after the clear makes the label show the line state once the registers are
         ' cleared.
         PollIRQB()
@@ -86,7 +86,7 @@ Partial Public Class D3676
 
         ' No poll follows this reset, so InterruptFlag keeps its previous text until the next
         ' clear.
-        DC590B.FTDIsend("sS78S1ES00p")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676HRST & "S00p")
 
     End Sub
 
@@ -106,11 +106,11 @@ Partial Public Class D3676
                 ' Convert.ToByte throws if the box is empty, not hex, or larger than ff. The box
                 ' must already hold a valid byte before any option is clicked.
                 TempBuck1Burst = Convert.ToByte(BUCK1writeBox.Text, 16)
-                ' 159 is &H9F, which clears bits 5 and 6 (the two mode bits) and keeps every other
-                ' bit. Burst then sets bit 5. For example, "c5" And 9f = 85, then Or 20 gives
+                ' BuckSkipMask is &H9F, which clears bits 5 and 6 (the two mode bits) and keeps every
+                ' other bit. Burst then sets bit 5. For example, "c5" And 9f = 85, then Or 20 gives
                 ' "a5".
-                TempBuck1Burst = 159 And TempBuck1Burst
-                TempBuck1Burst = 32 Or TempBuck1Burst
+                TempBuck1Burst = BuckSkipMask And TempBuck1Burst
+                TempBuck1Burst = BuckBurstMask Or TempBuck1Burst
 
                 ' Convert.ToString with base 16 drops leading zeros and writes lowercase. Padding
                 ' values below 16 keeps the box at two digits, so 5 is shown as "05", not "5".
@@ -137,10 +137,10 @@ Partial Public Class D3676
             If optBuck1Forced.Checked = True Then
 
                 TempBuck1Forced = Convert.ToByte(BUCK1writeBox.Text, 16)
-                TempBuck1Forced = 159 And TempBuck1Forced
+                TempBuck1Forced = BuckSkipMask And TempBuck1Forced
                 ' Forced is bit 6 alone after the same &H9F mask. For example, "a5" becomes 85,
                 ' then "c5".
-                TempBuck1Forced = 64 Or TempBuck1Forced
+                TempBuck1Forced = BuckContMask Or TempBuck1Forced
 
                 If TempBuck1Forced < 16 Then
                     BUCK1writeBox.Text = "0" & Convert.ToString(TempBuck1Forced, 16)
@@ -164,7 +164,7 @@ Partial Public Class D3676
                 TempBuck1skip = Convert.ToByte(BUCK1writeBox.Text, 16)
                 ' Skip is the encoding with bits 5 and 6 both clear, so only the mask is applied.
                 ' For example, "c5" becomes "85".
-                TempBuck1skip = 159 And TempBuck1skip
+                TempBuck1skip = BuckSkipMask And TempBuck1skip
 
                 If TempBuck1skip < 16 Then
                     BUCK1writeBox.Text = "0" & Convert.ToString(TempBuck1skip, 16)
@@ -186,9 +186,9 @@ Partial Public Class D3676
             If optBuck2Burst.Checked = True Then
 
                 TempBuck2Burst = Convert.ToByte(BUCK2writeBox.Text, 16)
-                TempBuck2Burst = 159 And TempBuck2Burst
+                TempBuck2Burst = BuckSkipMask And TempBuck2Burst
                 ' Same bit 5/6 mode encoding as channel 1, applied to BUCK2.
-                TempBuck2Burst = 32 Or TempBuck2Burst
+                TempBuck2Burst = BuckBurstMask Or TempBuck2Burst
 
                 If TempBuck2Burst < 16 Then
                     BUCK2writeBox.Text = "0" & Convert.ToString(TempBuck2Burst, 16)
@@ -214,8 +214,8 @@ Partial Public Class D3676
             If optBuck2Forced.Checked = True Then
 
                 TempBuck2Forced = Convert.ToByte(BUCK2writeBox.Text, 16)
-                TempBuck2Forced = 159 And TempBuck2Forced
-                TempBuck2Forced = 64 Or TempBuck2Forced
+                TempBuck2Forced = BuckSkipMask And TempBuck2Forced
+                TempBuck2Forced = BuckContMask Or TempBuck2Forced
 
                 If TempBuck2Forced < 16 Then
                     BUCK2writeBox.Text = "0" & Convert.ToString(TempBuck2Forced, 16)
@@ -239,7 +239,7 @@ Partial Public Class D3676
             If optBuck2Skip.Checked = True Then
 
                 TempBuck2skip = Convert.ToByte(BUCK2writeBox.Text, 16)
-                TempBuck2skip = 159 And TempBuck2skip
+                TempBuck2skip = BuckSkipMask And TempBuck2skip
 
                 If TempBuck2skip < 16 Then
                     BUCK2writeBox.Text = "0" & Convert.ToString(TempBuck2skip, 16)
@@ -264,9 +264,9 @@ Partial Public Class D3676
             If optBuck3Burst.Checked = True Then
 
                 TempBuck3Burst = Convert.ToByte(BUCK3writeBox.Text, 16)
-                TempBuck3Burst = 159 And TempBuck3Burst
+                TempBuck3Burst = BuckSkipMask And TempBuck3Burst
                 ' Same bit 5/6 mode encoding as channel 1, applied to BUCK3.
-                TempBuck3Burst = 32 Or TempBuck3Burst
+                TempBuck3Burst = BuckBurstMask Or TempBuck3Burst
 
                 If TempBuck3Burst < 16 Then
                     BUCK3writeBox.Text = "0" & Convert.ToString(TempBuck3Burst, 16)
@@ -292,8 +292,8 @@ Partial Public Class D3676
             If optBuck3Forced.Checked = True Then
 
                 TempBuck3Forced = Convert.ToByte(BUCK3writeBox.Text, 16)
-                TempBuck3Forced = 159 And TempBuck3Forced
-                TempBuck3Forced = 64 Or TempBuck3Forced
+                TempBuck3Forced = BuckSkipMask And TempBuck3Forced
+                TempBuck3Forced = BuckContMask Or TempBuck3Forced
 
                 If TempBuck3Forced < 16 Then
                     BUCK3writeBox.Text = "0" & Convert.ToString(TempBuck3Forced, 16)
@@ -317,7 +317,7 @@ Partial Public Class D3676
             If optBuck3Skip.Checked = True Then
 
                 TempBuck3skip = Convert.ToByte(BUCK3writeBox.Text, 16)
-                TempBuck3skip = 159 And TempBuck3skip
+                TempBuck3skip = BuckSkipMask And TempBuck3skip
 
                 If TempBuck3skip < 16 Then
                     BUCK3writeBox.Text = "0" & Convert.ToString(TempBuck3skip, 16)
@@ -343,9 +343,9 @@ Partial Public Class D3676
             If optBuck4Burst.Checked = True Then
 
                 TempBuck4Burst = Convert.ToByte(BUCK4writeBox.Text, 16)
-                TempBuck4Burst = 159 And TempBuck4Burst
+                TempBuck4Burst = BuckSkipMask And TempBuck4Burst
                 ' Same bit 5/6 mode encoding as channel 1, applied to BUCK4.
-                TempBuck4Burst = 32 Or TempBuck4Burst
+                TempBuck4Burst = BuckBurstMask Or TempBuck4Burst
 
                 If TempBuck4Burst < 16 Then
                     BUCK4writeBox.Text = "0" & Convert.ToString(TempBuck4Burst, 16)
@@ -371,8 +371,8 @@ Partial Public Class D3676
             If optBuck4Forced.Checked = True Then
 
                 TempBuck4Forced = Convert.ToByte(BUCK4writeBox.Text, 16)
-                TempBuck4Forced = 159 And TempBuck4Forced
-                TempBuck4Forced = 64 Or TempBuck4Forced
+                TempBuck4Forced = BuckSkipMask And TempBuck4Forced
+                TempBuck4Forced = BuckContMask Or TempBuck4Forced
 
                 If TempBuck4Forced < 16 Then
                     BUCK4writeBox.Text = "0" & Convert.ToString(TempBuck4Forced, 16)
@@ -396,7 +396,7 @@ Partial Public Class D3676
             If optBuck4Skip.Checked = True Then
 
                 TempBuck4skip = Convert.ToByte(BUCK4writeBox.Text, 16)
-                TempBuck4skip = 159 And TempBuck4skip
+                TempBuck4skip = BuckSkipMask And TempBuck4skip
 
                 If TempBuck4skip < 16 Then
                     BUCK4writeBox.Text = "0" & Convert.ToString(TempBuck4skip, 16)
@@ -422,9 +422,9 @@ Partial Public Class D3676
 
             If OptBuck1Norm.Checked = True Then
 
-                ' 223 is &HDF, which clears only bit 5, the standby bit, and leaves the rest of
-                ' DVB1A. For example, "3f" becomes "1f".
-                DVB1A_Value = DVB1A_Value And 223
+                ' BuckNormSelMask is &HDF, which clears only bit 5, the standby bit, and leaves the
+                ' rest of DVB1A. For example, "3f" becomes "1f".
+                DVB1A_Value = DVB1A_Value And BuckNormSelMask
 
             End If
 
@@ -453,7 +453,7 @@ Partial Public Class D3676
             If OptBuck1Stby.Checked = True Then
 
                 ' Setting bit 5 selects standby. For example, "1f" becomes "3f".
-                DVB1A_Value = DVB1A_Value Or 32
+                DVB1A_Value = DVB1A_Value Or BuckStbySelMask
 
             End If
 
@@ -481,7 +481,7 @@ Partial Public Class D3676
 
             If OptBuck2Norm.Checked = True Then
 
-                DVB2A_Value = DVB2A_Value And 223
+                DVB2A_Value = DVB2A_Value And BuckNormSelMask
 
             End If
 
@@ -508,7 +508,7 @@ Partial Public Class D3676
 
             If OptBuck2Stby.Checked = True Then
 
-                DVB2A_Value = DVB2A_Value Or 32
+                DVB2A_Value = DVB2A_Value Or BuckStbySelMask
 
             End If
 
@@ -532,7 +532,7 @@ Partial Public Class D3676
 
             If OptBuck3Norm.Checked = True Then
 
-                DVB3A_Value = DVB3A_Value And 223
+                DVB3A_Value = DVB3A_Value And BuckNormSelMask
 
             End If
 
@@ -558,7 +558,7 @@ Partial Public Class D3676
 
             If OptBuck3Stby.Checked = True Then
 
-                DVB3A_Value = DVB3A_Value Or 32
+                DVB3A_Value = DVB3A_Value Or BuckStbySelMask
 
             End If
 
@@ -582,7 +582,7 @@ Partial Public Class D3676
 
             If OptBuck4Norm.Checked = True Then
 
-                DVB4A_Value = DVB4A_Value And 223
+                DVB4A_Value = DVB4A_Value And BuckNormSelMask
 
             End If
 
@@ -608,7 +608,7 @@ Partial Public Class D3676
 
             If OptBuck4Stby.Checked = True Then
 
-                DVB4A_Value = DVB4A_Value Or 32
+                DVB4A_Value = DVB4A_Value Or BuckStbySelMask
 
             End If
 
@@ -637,9 +637,9 @@ Partial Public Class D3676
             ' with index 0 becomes "04".
             If ComboBoxBuck1Freq.SelectedIndex = 0 Then
 
-                TempBuck1Freq1 = 4 Or TempBuck1Freq1
+                TempBuck1Freq1 = BuckFreq1125 Or TempBuck1Freq1
             ElseIf ComboBoxBuck1Freq.SelectedIndex = 1 Then
-                TempBuck1Freq1 = &HFB And TempBuck1Freq1
+                TempBuck1Freq1 = BuckFreq225 And TempBuck1Freq1
             End If
 
             If TempBuck1Freq1 < 16 Then
@@ -664,9 +664,9 @@ Partial Public Class D3676
             If ComboBoxBuck2Freq.SelectedIndex = 0 Then
 
                 ' Same bit 2 frequency encoding as channel 1.
-                TempBuck2Freq1 = 4 Or TempBuck2Freq1
+                TempBuck2Freq1 = BuckFreq1125 Or TempBuck2Freq1
             ElseIf ComboBoxBuck2Freq.SelectedIndex = 1 Then
-                TempBuck2Freq1 = &HFB And TempBuck2Freq1
+                TempBuck2Freq1 = BuckFreq225 And TempBuck2Freq1
             End If
 
             If TempBuck2Freq1 < 16 Then
@@ -693,9 +693,9 @@ Partial Public Class D3676
             If ComboBoxBuck3Freq.SelectedIndex = 0 Then
 
                 ' Same bit 2 frequency encoding as channel 1.
-                TempBuck3Freq1 = 4 Or TempBuck3Freq1
+                TempBuck3Freq1 = BuckFreq1125 Or TempBuck3Freq1
             ElseIf ComboBoxBuck3Freq.SelectedIndex = 1 Then
-                TempBuck3Freq1 = &HFB And TempBuck3Freq1
+                TempBuck3Freq1 = BuckFreq225 And TempBuck3Freq1
             End If
 
             If TempBuck3Freq1 < 16 Then
@@ -723,9 +723,9 @@ Partial Public Class D3676
             If ComboBoxBuck4Freq.SelectedIndex = 0 Then
 
                 ' Same bit 2 frequency encoding as channel 1.
-                TempBuck4Freq1 = 4 Or TempBuck4Freq1
+                TempBuck4Freq1 = BuckFreq1125 Or TempBuck4Freq1
             ElseIf ComboBoxBuck4Freq.SelectedIndex = 1 Then
-                TempBuck4Freq1 = &HFB And TempBuck4Freq1
+                TempBuck4Freq1 = BuckFreq225 And TempBuck4Freq1
             End If
 
             If TempBuck4Freq1 < 16 Then
@@ -753,9 +753,9 @@ Partial Public Class D3676
             ' becomes "0c".
             If ComboboxBuck1Phase.SelectedIndex = 0 Then
 
-                TempBuck1Phase = &HF7 And TempBuck1Phase
+                TempBuck1Phase = BuckPhase1 And TempBuck1Phase
             ElseIf ComboboxBuck1Phase.SelectedIndex = 1 Then
-                TempBuck1Phase = 8 Or TempBuck1Phase
+                TempBuck1Phase = Buckphase2 Or TempBuck1Phase
 
             End If
 
@@ -779,9 +779,9 @@ Partial Public Class D3676
             ' Same bit 3 phase encoding as channel 1.
             If ComboBoxBuck2Phase.SelectedIndex = 0 Then
 
-                TempBuck2Phase = &HF7 And TempBuck2Phase
+                TempBuck2Phase = BuckPhase1 And TempBuck2Phase
             ElseIf ComboBoxBuck2Phase.SelectedIndex = 1 Then
-                TempBuck2Phase = 8 Or TempBuck2Phase
+                TempBuck2Phase = Buckphase2 Or TempBuck2Phase
 
             End If
 
@@ -805,9 +805,9 @@ Partial Public Class D3676
             ' Same bit 3 phase encoding as channel 1.
             If ComboBoxBuck3Phase.SelectedIndex = 0 Then
 
-                TempBuck3Phase = &HF7 And TempBuck3Phase
+                TempBuck3Phase = BuckPhase1 And TempBuck3Phase
             ElseIf ComboBoxBuck3Phase.SelectedIndex = 1 Then
-                TempBuck3Phase = 8 Or TempBuck3Phase
+                TempBuck3Phase = Buckphase2 Or TempBuck3Phase
 
             End If
 
@@ -831,9 +831,9 @@ Partial Public Class D3676
             ' Same bit 3 phase encoding as channel 1.
             If ComboBoxBuck4Phase.SelectedIndex = 0 Then
 
-                TempBuck4Phase = &HF7 And TempBuck4Phase
+                TempBuck4Phase = BuckPhase1 And TempBuck4Phase
             ElseIf ComboBoxBuck4Phase.SelectedIndex = 1 Then
-                TempBuck4Phase = 8 Or TempBuck4Phase
+                TempBuck4Phase = Buckphase2 Or TempBuck4Phase
 
             End If
 
@@ -857,9 +857,9 @@ Partial Public Class D3676
             ' becomes "0d".
             If ComboBoxdvdtBuck1.SelectedIndex = 0 Then
 
-                dvdtBuck1_Temp = &HFE And dvdtBuck1_Temp
+                dvdtBuck1_Temp = dvdtSlowMask And dvdtBuck1_Temp
             ElseIf ComboBoxdvdtBuck1.SelectedIndex = 1 Then
-                dvdtBuck1_Temp = 1 Or dvdtBuck1_Temp
+                dvdtBuck1_Temp = dvdtFastMask Or dvdtBuck1_Temp
 
             End If
 
@@ -881,9 +881,9 @@ Partial Public Class D3676
             ' Same bit 0 slew encoding as channel 1.
             If ComboBoxdvdtBuck2.SelectedIndex = 0 Then
 
-                dvdtBuck2_Temp = &HFE And dvdtBuck2_Temp
+                dvdtBuck2_Temp = dvdtSlowMask And dvdtBuck2_Temp
             ElseIf ComboBoxdvdtBuck2.SelectedIndex = 1 Then
-                dvdtBuck2_Temp = 1 Or dvdtBuck2_Temp
+                dvdtBuck2_Temp = dvdtFastMask Or dvdtBuck2_Temp
 
             End If
 
@@ -905,9 +905,9 @@ Partial Public Class D3676
             ' Same bit 0 slew encoding as channel 1.
             If ComboBoxdvdtBuck3.SelectedIndex = 0 Then
 
-                dvdtBuck3_Temp = &HFE And dvdtBuck3_Temp
+                dvdtBuck3_Temp = dvdtSlowMask And dvdtBuck3_Temp
             ElseIf ComboBoxdvdtBuck3.SelectedIndex = 1 Then
-                dvdtBuck3_Temp = 1 Or dvdtBuck3_Temp
+                dvdtBuck3_Temp = dvdtFastMask Or dvdtBuck3_Temp
 
             End If
 
@@ -929,9 +929,9 @@ Partial Public Class D3676
             ' Same bit 0 slew encoding as channel 1.
             If ComboBoxdvdtBuck4.SelectedIndex = 0 Then
 
-                dvdtBuck4_Temp = &HFE And dvdtBuck4_Temp
+                dvdtBuck4_Temp = dvdtSlowMask And dvdtBuck4_Temp
             ElseIf ComboBoxdvdtBuck4.SelectedIndex = 1 Then
-                dvdtBuck4_Temp = 1 Or dvdtBuck4_Temp
+                dvdtBuck4_Temp = dvdtFastMask Or dvdtBuck4_Temp
 
             End If
 

@@ -16,13 +16,13 @@ Partial Public Class D3676
     Private Sub updateknobs()
 
         'Buck1
-        Buck1NormDACslider.value = 31 - (Convert.ToByte(DVB1AwriteBox.Text, 16) And &H1F)
+        Buck1NormDACslider.value = 31 - (Convert.ToByte(DVB1AwriteBox.Text, 16) And DACCodeMask)
         ' Setting the slider's value does not go through the Scroll handler, so the change routine
         ' is called directly. It refreshes the Vref and Set boxes and rewrites DVB1A. If the
         ' rewrite changes the text, even just hex letter case, TextChanged fires and can send the
         ' register.
         Buck1NormDACslider_Change(Buck1NormDACslider.value)
-        Buck1STBYDACslider.value = 31 - (Convert.ToByte(DVB1BwriteBox.Text, 16) And &H1F)
+        Buck1STBYDACslider.value = 31 - (Convert.ToByte(DVB1BwriteBox.Text, 16) And DACCodeMask)
         Buck1STBYDACslider_Change(Buck1STBYDACslider.value)
         ' Bit 5 (&H20) of DVB1A selects the standby option. Only the set case is handled here.
         If Convert.ToByte(DVB1AwriteBox.Text, 16) And &H20 Then
@@ -61,9 +61,9 @@ Partial Public Class D3676
         End If
 
         'Buck2
-        Buck2NormDACslider.value = 31 - (Convert.ToByte(DVB2AwriteBox.Text, 16) And &H1F)
+        Buck2NormDACslider.value = 31 - (Convert.ToByte(DVB2AwriteBox.Text, 16) And DACCodeMask)
         Buck2NormDACslider_Change(Buck2NormDACslider.value)
-        Buck2STBYDACslider.value = 31 - (Convert.ToByte(DVB2BwriteBox.Text, 16) And &H1F)
+        Buck2STBYDACslider.value = 31 - (Convert.ToByte(DVB2BwriteBox.Text, 16) And DACCodeMask)
         Buck2STBYDACslider_Change(Buck2STBYDACslider.value)
         If Convert.ToByte(DVB2AwriteBox.Text, 16) And &H20 Then
             OptBuck2Stby.Checked = True
@@ -95,9 +95,9 @@ Partial Public Class D3676
         End If
 
         'Buck3
-        Buck3NormDACslider.value = 31 - (Convert.ToByte(DVB3AwriteBox.Text, 16) And &H1F)
+        Buck3NormDACslider.value = 31 - (Convert.ToByte(DVB3AwriteBox.Text, 16) And DACCodeMask)
         Buck3NormDACslider_Change(Buck3NormDACslider.value)
-        Buck3STBYDACslider.value = 31 - (Convert.ToByte(DVB3BwriteBox.Text, 16) And &H1F)
+        Buck3STBYDACslider.value = 31 - (Convert.ToByte(DVB3BwriteBox.Text, 16) And DACCodeMask)
         Buck3STBYDACslider_Change(Buck3STBYDACslider.value)
         If Convert.ToByte(DVB3AwriteBox.Text, 16) And &H20 Then
             OptBuck3Stby.Checked = True
@@ -129,9 +129,9 @@ Partial Public Class D3676
         End If
 
         'Buck4
-        Buck4NormDACslider.value = 31 - (Convert.ToByte(DVB4AwriteBox.Text, 16) And &H1F)
+        Buck4NormDACslider.value = 31 - (Convert.ToByte(DVB4AwriteBox.Text, 16) And DACCodeMask)
         Buck4NormDACslider_Change(Buck4NormDACslider.value)
-        Buck4STBYDACslider.value = 31 - (Convert.ToByte(DVB4BwriteBox.Text, 16) And &H1F)
+        Buck4STBYDACslider.value = 31 - (Convert.ToByte(DVB4BwriteBox.Text, 16) And DACCodeMask)
         Buck4STBYDACslider_Change(Buck4STBYDACslider.value)
         If Convert.ToByte(DVB4AwriteBox.Text, 16) And &H20 Then
             OptBuck4Stby.Checked = True
@@ -261,10 +261,10 @@ Partial Public Class D3676
         Buck1NORMSetBox.Text = Math.Round(ResistorValues3676.Vout1Mult * (CSng(Buck1NORMVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        ' And binds tighter than Or, so this is (code And &H1F) Or (register And &HE0). The upper
-        ' three bits, including the standby bit, are kept. For example, register "25" with code 10
+        ' And binds tighter than Or, so this is (code And DACCodeMask) Or (register And
+        ' DACClearMask). The upper three bits, including the standby bit, are kept. For example, register "25" with code 10
         ' gives &H20 Or &H0A = &H2A, shown as "2a".
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB1AwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB1AwriteBox.Text, 16) And DACClearMask
         ' The box text is pasted straight into the send string, so it must always be two hex
         ' digits. Values below 16 get a leading zero.
         If newvalue < 16 Then
@@ -288,7 +288,7 @@ Partial Public Class D3676
         Buck1STBYSetBox.Text = Math.Round(ResistorValues3676.Vout1Mult * (CSng(Buck1STBYVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB1BwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB1BwriteBox.Text, 16) And DACClearMask
         If newvalue < 16 Then
             DVB1BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
         Else
@@ -311,7 +311,7 @@ Partial Public Class D3676
         Buck2NORMSetBox.Text = Math.Round(ResistorValues3676.Vout2Mult * (CSng(Buck2NORMVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB2AwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB2AwriteBox.Text, 16) And DACClearMask
         If newvalue < 16 Then
             DVB2AwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
         Else
@@ -333,7 +333,7 @@ Partial Public Class D3676
         Buck2STBYSetBox.Text = Math.Round(ResistorValues3676.Vout2Mult * (CSng(Buck2STBYVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB2BwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB2BwriteBox.Text, 16) And DACClearMask
         If newvalue < 16 Then
             DVB2BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
         Else
@@ -356,7 +356,7 @@ Partial Public Class D3676
         Buck3NORMSetBox.Text = Math.Round(ResistorValues3676.Vout3Mult * (CSng(Buck3NORMVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB3AwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB3AwriteBox.Text, 16) And DACClearMask
         If newvalue < 16 Then
             DVB3AwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
         Else
@@ -377,7 +377,7 @@ Partial Public Class D3676
         Buck3STBYSetBox.Text = Math.Round(ResistorValues3676.Vout3Mult * (CSng(Buck3STBYVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB3BwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB3BwriteBox.Text, 16) And DACClearMask
         If newvalue < 16 Then
             DVB3BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
         Else
@@ -398,7 +398,7 @@ Partial Public Class D3676
         Buck4NORMSetBox.Text = Math.Round(ResistorValues3676.Vout4Mult * (CSng(Buck4NORMVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB4AwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB4AwriteBox.Text, 16) And DACClearMask
         If newvalue < 16 Then
             DVB4AwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
         Else
@@ -419,7 +419,7 @@ Partial Public Class D3676
         Buck4STBYSetBox.Text = Math.Round(ResistorValues3676.Vout4Mult * (CSng(Buck4STBYVrefBox.Text) / 1000), _
                                           3)
         Dim newvalue As Byte
-        newvalue = mynewvalue And &H1F Or Convert.ToByte(DVB4BwriteBox.Text, 16) And &HE0
+        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB4BwriteBox.Text, 16) And DACClearMask
         If newvalue < 16 Then
             DVB4BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
         Else
@@ -436,9 +436,9 @@ Partial Public Class D3676
     End Sub
 
     Private Sub SendBUCK1()
-        ' The two hex digits after "S78S" are the register address (01 for BUCK1), and the box
-        ' text is the data. Convert.ToString produces lowercase hex here.
-        DC590B.FTDIsend("sS78S01S" & BUCK1writeBox.Text & "pZ")
+        ' The chip's write address is followed by the register address, and the box text is the
+        ' data. Convert.ToString produces lowercase hex here.
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK1 & "S" & BUCK1writeBox.Text & "pZ")
         ' End terminates the whole application at once when the status check does not return 1.
         ' The other Send routines ignore the returned status.
         If TestFTDIStatus(1) <> 1 Then End
@@ -451,7 +451,7 @@ Partial Public Class D3676
     End Sub
     Private Sub SendBUCK2()
         ' BUCK2 is register 02. The registers follow in order through USER at &H14.
-        DC590B.FTDIsend("sS78S02S" & BUCK2writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK2 & "S" & BUCK2writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -461,7 +461,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendBUCK3()
-        DC590B.FTDIsend("sS78S03S" & BUCK3writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK3 & "S" & BUCK3writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendBUCK4()
-        DC590B.FTDIsend("sS78S04S" & BUCK4writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676BUCK4 & "S" & BUCK4writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendLDOA()
-        DC590B.FTDIsend("sS78S05S" & LDOAwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676LDOA & "S" & LDOAwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub LDOBwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LDOBwriteBox.TextChanged
@@ -490,7 +490,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendLDOB()
-        DC590B.FTDIsend("sS78S06S" & LDOBwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676LDOB & "S" & LDOBwriteBox.Text & "pZ")
         TestFTDIStatus(1)
 
     End Sub
@@ -501,7 +501,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendSQD1()
-        DC590B.FTDIsend("sS78S07S" & SQD1writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676SQD1 & "S" & SQD1writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -511,7 +511,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendSQD2()
-        DC590B.FTDIsend("sS78S08S" & SQD2writeBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676SQD2 & "S" & SQD2writeBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -521,7 +521,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendCNTRL()
-        DC590B.FTDIsend("sS78S09S" & CNTRLwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676CNTRL & "S" & CNTRLwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -531,7 +531,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB1A()
-        DC590B.FTDIsend("sS78S0AS" & DVB1AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB1A & "S" & DVB1AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub DVB1BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB1BwriteBox.TextChanged
@@ -540,7 +540,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB1B()
-        DC590B.FTDIsend("sS78S0BS" & DVB1BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB1B & "S" & DVB1BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -550,7 +550,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB2A()
-        DC590B.FTDIsend("sS78S0CS" & DVB2AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB2A & "S" & DVB2AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub DVB2BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB2BwriteBox.TextChanged
@@ -559,7 +559,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB2B()
-        DC590B.FTDIsend("sS78S0DS" & DVB2BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB2B & "S" & DVB2BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -572,7 +572,7 @@ Partial Public Class D3676
     ''' DVB3A is register &amp;H0E.
     ''' </summary>
     Private Sub SendDVB3A()
-        DC590B.FTDIsend("sS78S0ES" & DVB3AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB3A & "S" & DVB3AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub DVB3BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB3BwriteBox.TextChanged
@@ -581,7 +581,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB3B()
-        DC590B.FTDIsend("sS78S0FS" & DVB3BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB3B & "S" & DVB3BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -592,7 +592,7 @@ Partial Public Class D3676
     End Sub
     Private Sub SendDVB4A()
         ' DVB4A continues at register &H10, following &H0F for DVB3B.
-        DC590B.FTDIsend("sS78S10S" & DVB4AwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB4A & "S" & DVB4AwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
     Private Sub DVB4BwriteBox_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DVB4BwriteBox.TextChanged
@@ -601,7 +601,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendDVB4B()
-        DC590B.FTDIsend("sS78S11S" & DVB4BwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676DVB4B & "S" & DVB4BwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -611,7 +611,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendMSKIRQ()
-        DC590B.FTDIsend("sS78S12S" & MSKIRQwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676MSKIRQ & "S" & MSKIRQwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -621,7 +621,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendMSKPG()
-        DC590B.FTDIsend("sS78S13S" & MSKPGwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676MSKPG & "S" & MSKPGwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 
@@ -631,7 +631,7 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub SendUSER()
-        DC590B.FTDIsend("sS78S14S" & USERwriteBox.Text & "pZ")
+        DC590B.FTDIsend("sS" & Write3676Addr & "S" & Reg3676USER & "S" & USERwriteBox.Text & "pZ")
         TestFTDIStatus(1)
     End Sub
 #End Region
