@@ -72,7 +72,7 @@ Partial Public Class D3676
 
         Initing = False
 
-        DC590B.FTDIsend("sS6ES0CpZ") 'switch to i2c mode and set speed to 100khz
+        DC590B.FTDIsend("sS" & WritePICAddr & "S" & PICReInit & "pZ") 'switch to i2c mode and set speed to 100khz
         If (TestFTDIStatus(1) < 0) Then
             End
         End If

@@ -133,15 +133,15 @@ Partial Class Sequencingform
             ' 7-6 Buck 4. For example &HE4 (11 10 01 00) gives Buck 1 = 0, Buck 2 = 1, Buck 3 = 2,
             ' Buck 4 = 3. The shift binds before And, and each combo needs at least four items or
             ' SelectedIndex throws.
-            ComboBuck1Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) And &H3
-            ComboBuck2Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) >> 2 And &H3
-            ComboBuck3Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) >> 4 And &H3
-            ComboBuck4Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) >> 6 And &H3
+            ComboBuck1Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) And SequenceDownMask
+            ComboBuck2Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) >> 2 And SequenceDownMask
+            ComboBuck3Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) >> 4 And SequenceDownMask
+            ComboBuck4Down.SelectedIndex = Convert.ToByte(D3676.SQD1writeBox.Text, 16) >> 6 And SequenceDownMask
             ' SQD2 holds only three fields: bits 1-0 LDO2, 3-2 LDO3, 5-4 LDO4. Bits 7-6 are not
             ' shown here. Text that is not a hex byte throws before any combo is set.
-            ComboLDO2Down.SelectedIndex = Convert.ToByte(D3676.SQD2writeBox.Text, 16) And &H3
-            ComboLDO3Down.SelectedIndex = Convert.ToByte(D3676.SQD2writeBox.Text, 16) >> 2 And &H3
-            ComboLDO4Down.SelectedIndex = Convert.ToByte(D3676.SQD2writeBox.Text, 16) >> 4 And &H3
+            ComboLDO2Down.SelectedIndex = Convert.ToByte(D3676.SQD2writeBox.Text, 16) And SequenceDownMask
+            ComboLDO3Down.SelectedIndex = Convert.ToByte(D3676.SQD2writeBox.Text, 16) >> 2 And SequenceDownMask
+            ComboLDO4Down.SelectedIndex = Convert.ToByte(D3676.SQD2writeBox.Text, 16) >> 4 And SequenceDownMask
             ' Both the direct and the table reading boxes copy D3676's reading boxes. They are
             ' refreshed only when the form is shown, not while it stays open.
             B1DirectActual.Text = D3676.Buck1ActualBox.Text
@@ -218,19 +218,19 @@ Partial Class Sequencingform
             ButtonB1.Text = "Buck 1 is enabled"
             ' Or sets and And clears only this rail's bit in CurrentlyOn; the other six rails keep
             ' their state.
-            CurrentlyOn = CurrentlyOn Or 1
+            CurrentlyOn = CurrentlyOn Or B1On
         Else
             ButtonB1.BackColor = Color.Red
             ButtonB1.Text = "Buck 1 is disabled"
-            CurrentlyOn = CurrentlyOn And &HFE
+            CurrentlyOn = CurrentlyOn And B1Off
         End If
         ' Bit 7 (&H80) of the Buck 1 write register is its enable bit; the other seven bits are
         ' kept. For example "3A" turned on becomes &HBA, and "BA" turned off becomes &H3A.
         tempbyte2 = Convert.ToByte(D3676.BUCK1writeBox.Text, 16)
         If ButtonB1.Checked Then
-            tempbyte2 = tempbyte2 Or &H80
+            tempbyte2 = tempbyte2 Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And &H7F
+            tempbyte2 = tempbyte2 And BuckDisable
         End If
         ' Pad to two hex digits so the box always holds a full byte, e.g. &H85 with bit 7 cleared
         ' is 5, written "05".
@@ -248,7 +248,7 @@ Partial Class Sequencingform
             Else
                 tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS6ES0FS" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
@@ -260,18 +260,18 @@ Partial Class Sequencingform
             ButtonB2.BackColor = Color.Green
             ButtonB2.Text = "Buck 2 is enabled"
             ' Bit 1 is Buck 2's place in CurrentlyOn; &HFD clears just that bit.
-            CurrentlyOn = CurrentlyOn Or 2
+            CurrentlyOn = CurrentlyOn Or B2On
         Else
             ButtonB2.BackColor = Color.Red
             ButtonB2.Text = "Buck 2 is disabled"
-            CurrentlyOn = CurrentlyOn And &HFD
+            CurrentlyOn = CurrentlyOn And B2Off
         End If
         ' Same as Buck 1: bit 7 of BUCK2 is the enable bit, and the low seven bits are kept.
         tempbyte2 = Convert.ToByte(D3676.BUCK2writeBox.Text, 16)
         If ButtonB2.Checked Then
-            tempbyte2 = tempbyte2 Or &H80
+            tempbyte2 = tempbyte2 Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And &H7F
+            tempbyte2 = tempbyte2 And BuckDisable
         End If
         If tempbyte2 < 16 Then
             D3676.BUCK2writeBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
@@ -284,7 +284,7 @@ Partial Class Sequencingform
             Else
                 tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS6ES0FS" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
@@ -296,18 +296,18 @@ Partial Class Sequencingform
             ButtonB3.BackColor = Color.Green
             ButtonB3.Text = "Buck 3 is enabled"
             ' Bit 2 (value 4) is Buck 3 in CurrentlyOn.
-            CurrentlyOn = CurrentlyOn Or 4
+            CurrentlyOn = CurrentlyOn Or B3On
         Else
             ButtonB3.BackColor = Color.Red
             ButtonB3.Text = "Buck 3 is disabled"
-            CurrentlyOn = CurrentlyOn And &HFB
+            CurrentlyOn = CurrentlyOn And B3Off
         End If
         ' Bit 7 of BUCK3 is the enable bit; the other bits pass through.
         tempbyte2 = Convert.ToByte(D3676.BUCK3writeBox.Text, 16)
         If ButtonB3.Checked Then
-            tempbyte2 = tempbyte2 Or &H80
+            tempbyte2 = tempbyte2 Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And &H7F
+            tempbyte2 = tempbyte2 And BuckDisable
         End If
         If tempbyte2 < 16 Then
             D3676.BUCK3writeBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
@@ -320,7 +320,7 @@ Partial Class Sequencingform
             Else
                 tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS6ES0FS" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
@@ -332,18 +332,18 @@ Partial Class Sequencingform
             ButtonB4.BackColor = Color.Green
             ButtonB4.Text = "Buck 4 is enabled"
             ' Bit 3 (value 8) is Buck 4 in CurrentlyOn.
-            CurrentlyOn = CurrentlyOn Or 8
+            CurrentlyOn = CurrentlyOn Or B4On
         Else
             ButtonB4.BackColor = Color.Red
             ButtonB4.Text = "Buck4 is disabled"
-            CurrentlyOn = CurrentlyOn And &HF7
+            CurrentlyOn = CurrentlyOn And B4Off
         End If
         ' Bit 7 of BUCK4 is the enable bit; the other bits pass through.
         tempbyte2 = Convert.ToByte(D3676.BUCK4writeBox.Text, 16)
         If ButtonB4.Checked Then
-            tempbyte2 = tempbyte2 Or &H80
+            tempbyte2 = tempbyte2 Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And &H7F
+            tempbyte2 = tempbyte2 And BuckDisable
         End If
         If tempbyte2 < 16 Then
             D3676.BUCK4writeBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
@@ -356,7 +356,7 @@ Partial Class Sequencingform
             Else
                 tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS6ES0FS" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
@@ -369,19 +369,19 @@ Partial Class Sequencingform
             ButtonLDO2.Text = "LDO2 is enabled"
             ' Bit 4 (&H10) is LDO2 in CurrentlyOn. From here on the value is at least 16, so no
             ' padding is added.
-            CurrentlyOn = CurrentlyOn Or &H10
+            CurrentlyOn = CurrentlyOn Or LDO2On
         Else
             ButtonLDO2.BackColor = Color.Red
             ButtonLDO2.Text = "LDO2 is disabled"
-            CurrentlyOn = CurrentlyOn And &HEF
+            CurrentlyOn = CurrentlyOn And LDO2Off
         End If
         ' LDO2's enable is bit 2 (&H4) of the LDOA register. LDO3 uses bit 5 of the same register,
         ' so this read-modify-write keeps LDO3's bit as it is.
         tempbyte2 = Convert.ToByte(D3676.LDOAwriteBox.Text, 16)
         If ButtonLDO2.Checked Then
-            tempbyte2 = tempbyte2 Or &H4
+            tempbyte2 = tempbyte2 Or LDO24Enable
         Else
-            tempbyte2 = tempbyte2 And &HFB
+            tempbyte2 = tempbyte2 And LDO24Disable
         End If
         If tempbyte2 < 16 Then
             D3676.LDOAwriteBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
@@ -394,7 +394,7 @@ Partial Class Sequencingform
             Else
                 tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS6ES0FS" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
@@ -406,19 +406,19 @@ Partial Class Sequencingform
             ButtonLDO3.BackColor = Color.Green
             ButtonLDO3.Text = "LDO3 is enabled"
             ' Bit 5 (&H20) is LDO3 in CurrentlyOn.
-            CurrentlyOn = CurrentlyOn Or &H20
+            CurrentlyOn = CurrentlyOn Or LDO3On
         Else
             ButtonLDO3.BackColor = Color.Red
             ButtonLDO3.Text = "LDO3 is disabled"
-            CurrentlyOn = CurrentlyOn And &HDF
+            CurrentlyOn = CurrentlyOn And LDO3Off
         End If
         ' LDO3's enable is bit 5 (&H20) of LDOA, shared with LDO2's bit 2. Reading the box fresh
         ' keeps whatever LDO2 last wrote. For example "04" turned on becomes &H24.
         tempbyte2 = Convert.ToByte(D3676.LDOAwriteBox.Text, 16)
         If ButtonLDO3.Checked Then
-            tempbyte2 = tempbyte2 Or &H20
+            tempbyte2 = tempbyte2 Or LDO3Enable
         Else
-            tempbyte2 = tempbyte2 And &HDF
+            tempbyte2 = tempbyte2 And LDO3Disable
         End If
         If tempbyte2 < 16 Then
             D3676.LDOAwriteBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
@@ -431,7 +431,7 @@ Partial Class Sequencingform
             Else
                 tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS6ES0FS" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
@@ -444,18 +444,18 @@ Partial Class Sequencingform
             ButtonLDO4.Text = "LDO4 is enabled"
             ' Bit 6 (&H40) is LDO4 in CurrentlyOn, the highest bit used. Bit 7 is never set, so
             ' CurrentlyOn never goes above &H7F.
-            CurrentlyOn = CurrentlyOn Or &H40
+            CurrentlyOn = CurrentlyOn Or LDO4On
         Else
             ButtonLDO4.BackColor = Color.Red
             ButtonLDO4.Text = "LDO4 is disabled"
-            CurrentlyOn = CurrentlyOn And &HBF
+            CurrentlyOn = CurrentlyOn And LDO4Off
         End If
         ' LDO4's enable is bit 2 (&H4) of the LDOB register, not LDOA.
         tempbyte2 = Convert.ToByte(D3676.LDOBwriteBox.Text, 16)
         If ButtonLDO4.Checked Then
-            tempbyte2 = tempbyte2 Or &H4
+            tempbyte2 = tempbyte2 Or LDO24Enable
         Else
-            tempbyte2 = tempbyte2 And &HFB
+            tempbyte2 = tempbyte2 And LDO24Disable
         End If
         If tempbyte2 < 16 Then
             D3676.LDOBwriteBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
@@ -468,7 +468,7 @@ Partial Class Sequencingform
             Else
                 tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS6ES0FS" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub

@@ -14,7 +14,7 @@ Partial Friend Class Sequencingform
                 D3676.ModeTextBox.Text = "Direct Mode"
 
                 'enable SSEQM bit (CNTRL<5>)
-                Commandbyte = Convert.ToByte(D3676.CNTRLwriteBox.Text, 16) Or &H20 Or &H80
+                Commandbyte = Convert.ToByte(D3676.CNTRLwriteBox.Text, 16) Or DirectControl Or PWR_ONOnMask
                 ' Bit 7 is set along with SSEQM, so the result is at least &H80 and never needs
                 ' padding: "05" becomes "a5".
                 If Commandbyte < 16 Then
@@ -23,7 +23,7 @@ Partial Friend Class Sequencingform
                     D3676.CNTRLwriteBox.Text = Convert.ToString(Commandbyte, 16)
                 End If
 
-                D3676.DC590B.FTDIsend("sS6ES0BpZ")
+                D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICSetDirect & "pZ")
                 D3676.TestFTDIStatus(1)
 
                 'finds currently enabled rails then sends those to CONTROL register
@@ -33,29 +33,29 @@ Partial Friend Class Sequencingform
                     ' CurrentlyOn is a field, not a local. Bits are only ORed in, so a rail stays
                     ' in the mask until the else branch zeroes it. B1 is bit 0, and so on up to
                     ' LDO4 at bit 6.
-                    CurrentlyOn = CurrentlyOn Or &H1
+                    CurrentlyOn = CurrentlyOn Or B1On
                 End If
                 If ButtonB2.Checked = True Then
-                    CurrentlyOn = CurrentlyOn Or &H2
+                    CurrentlyOn = CurrentlyOn Or B2On
                 End If
                 If ButtonB3.Checked = True Then
-                    CurrentlyOn = CurrentlyOn Or &H4
+                    CurrentlyOn = CurrentlyOn Or B3On
                 End If
                 If ButtonB4.Checked = True Then
-                    CurrentlyOn = CurrentlyOn Or &H8
+                    CurrentlyOn = CurrentlyOn Or B4On
                 End If
                 If ButtonLDO2.Checked = True Then
-                    CurrentlyOn = CurrentlyOn Or &H10
+                    CurrentlyOn = CurrentlyOn Or LDO2On
                 End If
                 If ButtonLDO3.Checked = True Then
-                    CurrentlyOn = CurrentlyOn Or &H20
+                    CurrentlyOn = CurrentlyOn Or LDO3On
                 End If
                 If ButtonLDO4.Checked = True Then
-                    CurrentlyOn = CurrentlyOn Or &H40
+                    CurrentlyOn = CurrentlyOn Or LDO4On
                 End If
 
                 ' Bit 7 is always set in the mask sent, whichever rails are checked.
-                CurrentlyOn = CurrentlyOn Or &H80
+                CurrentlyOn = CurrentlyOn Or PWR_ONOnMask
                 If CurrentlyOn < 15 Then
                     CurrentlyOnString = "0" + Convert.ToString(CurrentlyOn, 16)
                 Else
@@ -64,7 +64,7 @@ Partial Friend Class Sequencingform
 
                 ' The rail mask goes to the board as two hex digits in this frame, after the mode
                 ' frame sent above.
-                D3676.DC590B.FTDIsend("sS6ES0FS" + CurrentlyOnString + "pZ")
+                D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
                 D3676.TestFTDIStatus(1)
 
                 ButtonDirectMode.BackColor = Color.Green
@@ -121,7 +121,7 @@ Partial Friend Class Sequencingform
             ' A refusal unchecks the button while sequence mode is on; then the mode stays as it is.
             D3676.ModeTextBox.Text = "Normal Mode"
             'disable SSEQM bit (CNTRL<5>)
-            Commandbyte = (Convert.ToByte(D3676.CNTRLwriteBox.Text, 16) And &H7F And &HDF)
+            Commandbyte = (Convert.ToByte(D3676.CNTRLwriteBox.Text, 16) And PWR_ONOffMask And NoDirectControl)
             ' Clearing bits 7 and 5 together is the single mask &H5F: "a5" becomes "05", and here
             ' the padding is needed.
             If Commandbyte < 16 Then
@@ -130,7 +130,7 @@ Partial Friend Class Sequencingform
                 D3676.CNTRLwriteBox.Text = Convert.ToString(Commandbyte, 16)
             End If
 
-            D3676.DC590B.FTDIsend("sS6ES0CpZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICReInit & "pZ")
             D3676.TestFTDIStatus(1)
 
             ButtonDirectMode.BackColor = Color.Red
@@ -193,7 +193,7 @@ Partial Friend Class Sequencingform
                 End If
 
 
-                D3676.DC590B.FTDIsend("sS6ES0ApZ")
+                D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICSetSequence & "pZ")
                 D3676.TestFTDIStatus(1)
                 ButtonSequenceMode.BackColor = Color.Green
                 ButtonSequenceMode.Text = ("Sequence Mode is enabled")
@@ -211,7 +211,7 @@ Partial Friend Class Sequencingform
                 D3676.checkAutoUpdateCommand.CheckState = CheckState.Checked
             End If
             ' Leaving sequence mode sends the same frame as leaving direct mode.
-            D3676.DC590B.FTDIsend("sS6ES0CpZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICReInit & "pZ")
             D3676.TestFTDIStatus(1)
             ButtonSequenceMode.BackColor = Color.Red
             ButtonSequenceMode.Text = ("Sequence Mode is disabled")
@@ -231,8 +231,8 @@ Partial Friend Class Sequencingform
         Dim DelayA As Byte = 0
         Dim TempResult As Integer
         Dim ThresholdValue As Byte = 0
-        Dim test As String
-        test = ""
+        Dim TableFrame As String
+        TableFrame = ""
         Dim AllControlNotWake As Boolean
 
         ' Only the seven rail inputs count here; the PWRON input has no WAKE mapping.
@@ -265,7 +265,7 @@ Partial Friend Class Sequencingform
                 ' B2, B3, B4, LDO2, LDO3, LDO4, PWRON. Each entry is control, delay, threshold,
                 ' and each byte is "S" plus two uppercase hex digits; "pZ" ends the frame. That is
                 ' 24 data bytes, and moving or dropping an entry shifts every later one.
-                test = "sS6ES0" + "DS00"
+                TableFrame = "sS" & D3676.WritePICAddr & "S" & D3676.PICLoadTable & "S00"
 
                 ' The threshold byte is volts / 4.096 V * 256, rounded. For example, 2.048 V gives
                 ' 128 (&H80). From about 4.088 V upward the value rounds to 256 or more, and
@@ -291,19 +291,19 @@ Partial Friend Class Sequencingform
                 ' Padding to two digits keeps every byte the same width in the frame: 9 becomes
                 ' "09".
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
 
@@ -318,19 +318,19 @@ Partial Friend Class Sequencingform
                     CtrlSetting += 1
                 End If
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
 
@@ -345,19 +345,19 @@ Partial Friend Class Sequencingform
                     CtrlSetting += 1
                 End If
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
                 ThresholdValue = Convert.ToByte(Math.Round(CSng(B4ThresholdTextBox.Text) / (2.048 * 2) * 256, 0))
@@ -370,19 +370,19 @@ Partial Friend Class Sequencingform
                     CtrlSetting = 9
                 End If
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
                 ThresholdValue = Convert.ToByte(Math.Round(CSng(LDO2ThresholdTextBox.Text) / (2.048 * 2) * 256, 0))
@@ -396,19 +396,19 @@ Partial Friend Class Sequencingform
                     CtrlSetting += 1
                 End If
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
                 ThresholdValue = Convert.ToByte(Math.Round(CSng(LDO3ThresholdTextBox.Text) / (2.048 * 2) * 256, 0))
@@ -422,19 +422,19 @@ Partial Friend Class Sequencingform
                     CtrlSetting += 1
                 End If
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
                 ThresholdValue = Convert.ToByte(Math.Round(CSng(LDO4ThresholdTextBox.Text) / (2.048 * 2) * 256, 0))
@@ -448,19 +448,19 @@ Partial Friend Class Sequencingform
                     CtrlSetting += 1
                 End If
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
                 ThresholdValue = Convert.ToByte(Math.Round(CSng(PWRONThresholdTextBox.Text) / (2.048 * 2) * 256, 0))
@@ -472,27 +472,27 @@ Partial Friend Class Sequencingform
                     CtrlSetting += 1
                 End If
                 If CtrlSetting < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(CtrlSetting, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(CtrlSetting, 16).ToUpper
                 End If
                 If DelayA < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(DelayA, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(DelayA, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(DelayA, 16).ToUpper
                 End If
                 If ThresholdValue < 16 Then
-                    test = test + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + "0" + Convert.ToString(ThresholdValue, 16).ToUpper
                 Else
-                    test = test + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
+                    TableFrame = TableFrame + "S" + Convert.ToString(ThresholdValue, 16).ToUpper
                 End If
 
-                test = test + "pZ"
+                TableFrame = TableFrame + "pZ"
 
                 ' The frame goes out only after every entry is built, so an exception in any
                 ' conversion above sends nothing. The '#' replacements have already been written
                 ' back by then.
-                D3676.DC590B.FTDIsend(test)
+                D3676.DC590B.FTDIsend(TableFrame)
                 D3676.TestFTDIStatus(1)
             End If
         Else
