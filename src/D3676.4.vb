@@ -61,12 +61,11 @@ Partial Public Class D3676
     Private Sub D3676_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 
-        Dim intTemp As Integer
         Dim Data As Byte
         Timer1.Enabled = False
 
         If (DC590B.FTDIopenbyname("USB SERIAL CONTROLLER") = "Open failed") Then
-            intTemp = MessageBox.Show("LTC3676 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show("LTC3676 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End
         End If
 
@@ -123,7 +122,7 @@ Partial Public Class D3676
 
         If (System.IO.File.Exists("LTC3676Data.dat") = True) Then
 
-            Dim dataLoader As New LTC3676PersistentData
+            Dim dataLoader As LTC3676PersistentData
             Using objFileStream As Stream = New FileStream("LTC3676Data.dat", FileMode.Open)
                 Dim objbinaryFormatter As New BinaryFormatter()
 

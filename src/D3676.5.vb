@@ -63,7 +63,7 @@ Partial Class D3676
 
         If System.IO.File.Exists("LTC3676Data.dat") Then
 
-            Dim Data As New LTC3676PersistentData()
+            Dim Data As LTC3676PersistentData
             Using BinaryStream As System.IO.Stream = New System.IO.FileStream("LTC3676Data.dat", IO.FileMode.Open)
 
                 Dim BinaryParser As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
@@ -148,11 +148,9 @@ Partial Class D3676
 
         DC590B.FTDIreceive(22)
 
-        Dim msgResult As Integer
+        If DC590B.strReadBuffer.Substring(0, 1) = "X" Then ' if "X" is received from the dongle
 
-        If DC590B.strReadBuffer.Substring(0, 1) = Chr(88) Then ' if "X" is received from the dongle
-
-            msgResult = MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End ' communications were lost, unexpectedly, to the target board.
 
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
@@ -162,7 +160,7 @@ Partial Class D3676
             strMissedRead = strMissedRead & vbCrLf
             strMissedRead = strMissedRead & "Please ensure DC1976A-A and Linduino are powered before connecting ribbon cable to J1"
 
-            msgResult = MessageBox.Show(strMissedRead, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show(strMissedRead, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             End
 
         Else
@@ -457,21 +455,7 @@ Partial Class D3676
     End Sub
 
     Private Sub cmdQSView_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdQSView.Click
-        Dim lpFile As String
-        Dim lpVerb As String
-        Dim lpParameters As String
-        Dim lpDirectory As String
-        Dim hwnd As Integer
-        Dim hInstance As Integer
-
-        hwnd = 0
-        lpVerb = "open"
-        lpFile = "http://www.vendor.example/search/searchResults.do?siteSearch=Search&siteCriteria=LTC3676"
-        lpParameters = CStr(0)
-        lpDirectory = CStr(0)
-
-        hInstance = FTDIinterface.ShellExecuteA(hwnd, lpVerb, lpFile, lpParameters, lpDirectory, 1)
-
+        FTDIinterface.ShellExecuteA(0, "open", "http://www.vendor.example/search/searchResults.do?siteSearch=Search&siteCriteria=LTC3676", "0", "0", 1)
     End Sub
 
     Private Sub CommandAdvanced_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandAdvanced.Click
@@ -513,11 +497,9 @@ Partial Class D3676
 
         DC590B.FTDIreceive(46)
 
-        Dim msgResult As Integer
+        If DC590B.strReadBuffer.Substring(0, 1) = "X" Then ' if "X" is received from the dongle
 
-        If DC590B.strReadBuffer.Substring(0, 1) = Chr(88) Then ' if "X" is received from the dongle
-
-            msgResult = MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End ' communications were lost, unexpectedly, to the target board.
 
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
@@ -527,7 +509,7 @@ Partial Class D3676
             strMissedRead = strMissedRead & vbCrLf
             strMissedRead = strMissedRead & "Please ensure DC1976A-A and Linduino are powered before connecting ribbon cable to J1"
 
-            msgResult = MessageBox.Show(strMissedRead, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show(strMissedRead, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             End
 
         Else
@@ -563,17 +545,16 @@ Partial Class D3676
 
     Public Function TestFTDIStatus(ByVal size As Integer) As Integer
         DC590B.strReadBuffer = ""
-        Dim msgResult As Integer
         If DC590B.FTDIreceive(CByte(size)) = "Read failed" Then
-            msgResult = MessageBox.Show("LTC3676 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("LTC3676 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TestFTDIStatus = -4
             Exit Function
         ElseIf DC590B.strReadBuffer.Length < size Then
-            msgResult = MessageBox.Show("Received insufficient bytes from target board!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Received insufficient bytes from target board!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TestFTDIStatus = -3
             Exit Function
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "X" Then ' if "X" (hex 0x58 or 88d) is received from the dongle
-            msgResult = MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Communications with LTC3676 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TestFTDIStatus = -2
             Exit Function
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
@@ -581,10 +562,10 @@ Partial Class D3676
             strMissedRead = strMissedRead & vbCrLf
             strMissedRead = strMissedRead & vbCrLf
             strMissedRead = strMissedRead & "Please ensure DC1976A-A and Linduino are powered before connecting ribbon cable to J1"
-            msgResult = MessageBox.Show(strMissedRead, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show(strMissedRead, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             TestFTDIStatus = -1
             Exit Function
-        ElseIf DC590B.strReadBuffer.Substring(size - 1, 1) = Convert.ToChar(10) Then
+        ElseIf DC590B.strReadBuffer.Substring(size - 1, 1) = vbLf Then
             TestFTDIStatus = size
             Exit Function
         End If

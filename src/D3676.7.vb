@@ -245,10 +245,9 @@ Partial Public Class D3676
 #Region "Slider Scroll and Text Changes"
     'Buck1
     Private Sub Buck1NormDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck1NormDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
         ' Only the final position of a drag is applied, so the register is written once per drag
         ' instead of at each intermediate step.
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck1NormDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -276,8 +275,7 @@ Partial Public Class D3676
     End Sub
 
     Private Sub Buck1STBYDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck1STBYDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck1STBYDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -299,8 +297,7 @@ Partial Public Class D3676
 
     'Buck2
     Private Sub Buck2NormDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck2NormDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck2NormDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -321,8 +318,7 @@ Partial Public Class D3676
     End Sub
 
     Private Sub Buck2StbyDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck2STBYDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck2STBYDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -344,8 +340,7 @@ Partial Public Class D3676
 
     'Buck3
     Private Sub Buck3NormDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck3NormDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck3NormDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -365,8 +360,7 @@ Partial Public Class D3676
     End Sub
 
     Private Sub Buck3StbyDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck3STBYDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck3STBYDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -386,8 +380,7 @@ Partial Public Class D3676
     End Sub
     'Buck4
     Private Sub Buck4NormDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck4NormDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck4NormDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -407,8 +400,7 @@ Partial Public Class D3676
     End Sub
 
     Private Sub Buck4STBYDACslider_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles Buck4STBYDACslider.Scroll
-        Dim eventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Buck4STBYDACslider_Change(eventArgs.NewValue)
         End If
     End Sub
