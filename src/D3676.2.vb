@@ -1,4 +1,3 @@
-Imports System.IO.Ports
 Partial Public Class D3676
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Partial Class D3676
     Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code "
+#Region "Loading, Readback and Dialogs"
     Private Sub commandLoadDefaults_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles commandLoadDefaults.Click
         BUCK1writeBox.Text = Reg3676BUCK1Def
         BUCK2writeBox.Text = Reg3676BUCK2Def

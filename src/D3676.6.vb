@@ -2,7 +2,6 @@ Partial Public Class D3676
     Inherits System.Windows.Forms.Form
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub checkAutoUpdateCommand_click(sender As Object, e As EventArgs) Handles checkAutoUpdateCommand.Click
 
         If checkAutoUpdateCommand.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -91,7 +90,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck1Burst_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck1Burst.Click
 
         Dim TempBuck1Burst As Byte
@@ -127,7 +125,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck1Forced_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck1Forced.Click
 
         Dim TempBuck1Forced As Byte
@@ -152,7 +149,6 @@ Partial Public Class D3676
 
     End Sub
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck1skip_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck1skip.Click
 
         Dim TempBuck1skip As Byte
@@ -176,7 +172,6 @@ Partial Public Class D3676
 
     End Sub
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck2Burst_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck2Burst.Click
 
         Dim TempBuck2Burst As Byte
@@ -204,7 +199,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck2Forced_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck2Forced.Click
 
         Dim TempBuck2Forced As Byte
@@ -230,7 +224,6 @@ Partial Public Class D3676
 
     End Sub
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck2skip_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck2Skip.Click
         Dim TempBuck2skip As Byte
 
@@ -255,7 +248,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck3Burst_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck3Burst.Click
 
         Dim TempBuck3Burst As Byte
@@ -282,7 +274,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck3Forced_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck3Forced.Click
 
         Dim TempBuck3Forced As Byte
@@ -308,7 +299,6 @@ Partial Public Class D3676
 
     End Sub
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck3skip_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck3Skip.Click
         Dim TempBuck3skip As Byte
 
@@ -333,7 +323,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck4Burst_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck4Burst.Click
 
         Dim TempBuck4Burst As Byte
@@ -361,7 +350,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck4Forced_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck4Forced.Click
 
         Dim TempBuck4Forced As Byte
@@ -387,7 +375,6 @@ Partial Public Class D3676
     End Sub
 
 
-    ' VB6-Converted to VB.net: click -> Handles clause added
     Private Sub optBuck4skip_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optBuck4Skip.Click
         Dim TempBuck4skip As Byte
 

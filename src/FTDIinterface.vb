@@ -9,7 +9,7 @@ Public Class FTDIinterface
     '++++++++++++++++++++++++++++++++++++++++
 
     '++++++++++++++++++++++++++++++++++++++++
-    'FT2XX.DLL link information
+    'FTD2XX.DLL link information
 
     Private Declare Function FT_OpenEx Lib "FTD2XX.DLL" (ByVal DeviceName As String, ByVal dwFlag As Integer, ByRef Handle As Integer) As UInteger
     Private Declare Function FT_Close Lib "FTD2XX.DLL" (ByVal Handle As Integer) As UInteger
@@ -23,7 +23,7 @@ Public Class FTDIinterface
     Public Declare Function ShellExecuteA Lib "shell32.dll" (ByVal Handle As Integer, ByVal Operation As String, ByVal File As String, ByVal Parameters As String, ByVal Directory As String, ByVal ShowCMD As Integer) As UInteger
 
     '++++++++++++++++++++++++++++++++++++++++
-    'FT2XX.DLL constant information
+    'FTD2XX.DLL constant information
     'status codes
     Const FT_OK As Integer = 0
     Const FT_INVALID_HANDLE As Integer = 1
