@@ -252,24 +252,24 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck1NormDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
+        Dim DACcode As Integer
         ' The value is converted back to the DAC code. Vref = code * DACstep + DACminV, and the
         ' Set box shows that value /1000 times the output multiplier, rounded to 3 decimals.
-        mynewvalue = 31 - value
-        Buck1NORMVrefBox.Text = mynewvalue * DACstep + DACminV
+        DACcode = 31 - value
+        Buck1NORMVrefBox.Text = DACcode * DACstep + DACminV
         Buck1NORMSetBox.Text = Math.Round(ResistorValues3676.Vout1Mult * (CSng(Buck1NORMVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
+        Dim RegisterValue As Byte
         ' And binds tighter than Or, so this is (code And DACCodeMask) Or (register And
-        ' DACClearMask). The upper three bits, including the standby bit, are kept. For example, register "25" with code 10
-        ' gives &H20 Or &H0A = &H2A, shown as "2a".
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB1AwriteBox.Text, 16) And DACClearMask
+        ' DACClearMask). The upper three bits, including the standby bit, are kept. For example,
+        ' register "25" with code 10 gives &H20 Or &H0A = &H2A, shown as "2a".
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB1AwriteBox.Text, 16) And DACClearMask
         ' The box text is pasted straight into the send string, so it must always be two hex
         ' digits. Values below 16 get a leading zero.
-        If newvalue < 16 Then
-            DVB1AwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        If RegisterValue < 16 Then
+            DVB1AwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB1AwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB1AwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
 
     End Sub
@@ -280,17 +280,17 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck1STBYDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
-        mynewvalue = 31 - value
-        Buck1STBYVrefBox.Text = mynewvalue * DACstep + DACminV
+        Dim DACcode As Integer
+        DACcode = 31 - value
+        Buck1STBYVrefBox.Text = DACcode * DACstep + DACminV
         Buck1STBYSetBox.Text = Math.Round(ResistorValues3676.Vout1Mult * (CSng(Buck1STBYVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB1BwriteBox.Text, 16) And DACClearMask
-        If newvalue < 16 Then
-            DVB1BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        Dim RegisterValue As Byte
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB1BwriteBox.Text, 16) And DACClearMask
+        If RegisterValue < 16 Then
+            DVB1BwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB1BwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB1BwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
 
     End Sub
@@ -302,17 +302,17 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck2NormDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
-        mynewvalue = 31 - value
-        Buck2NORMVrefBox.Text = mynewvalue * DACstep + DACminV
+        Dim DACcode As Integer
+        DACcode = 31 - value
+        Buck2NORMVrefBox.Text = DACcode * DACstep + DACminV
         Buck2NORMSetBox.Text = Math.Round(ResistorValues3676.Vout2Mult * (CSng(Buck2NORMVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB2AwriteBox.Text, 16) And DACClearMask
-        If newvalue < 16 Then
-            DVB2AwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        Dim RegisterValue As Byte
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB2AwriteBox.Text, 16) And DACClearMask
+        If RegisterValue < 16 Then
+            DVB2AwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB2AwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB2AwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
 
     End Sub
@@ -323,17 +323,17 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck2STBYDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
-        mynewvalue = 31 - value
-        Buck2STBYVrefBox.Text = mynewvalue * DACstep + DACminV
+        Dim DACcode As Integer
+        DACcode = 31 - value
+        Buck2STBYVrefBox.Text = DACcode * DACstep + DACminV
         Buck2STBYSetBox.Text = Math.Round(ResistorValues3676.Vout2Mult * (CSng(Buck2STBYVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB2BwriteBox.Text, 16) And DACClearMask
-        If newvalue < 16 Then
-            DVB2BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        Dim RegisterValue As Byte
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB2BwriteBox.Text, 16) And DACClearMask
+        If RegisterValue < 16 Then
+            DVB2BwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB2BwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB2BwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
 
     End Sub
@@ -345,17 +345,17 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck3NormDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
-        mynewvalue = 31 - value
-        Buck3NORMVrefBox.Text = mynewvalue * DACstep + DACminV
+        Dim DACcode As Integer
+        DACcode = 31 - value
+        Buck3NORMVrefBox.Text = DACcode * DACstep + DACminV
         Buck3NORMSetBox.Text = Math.Round(ResistorValues3676.Vout3Mult * (CSng(Buck3NORMVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB3AwriteBox.Text, 16) And DACClearMask
-        If newvalue < 16 Then
-            DVB3AwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        Dim RegisterValue As Byte
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB3AwriteBox.Text, 16) And DACClearMask
+        If RegisterValue < 16 Then
+            DVB3AwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB3AwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB3AwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
     End Sub
 
@@ -365,17 +365,17 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck3STBYDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
-        mynewvalue = 31 - value
-        Buck3STBYVrefBox.Text = mynewvalue * DACstep + DACminV
+        Dim DACcode As Integer
+        DACcode = 31 - value
+        Buck3STBYVrefBox.Text = DACcode * DACstep + DACminV
         Buck3STBYSetBox.Text = Math.Round(ResistorValues3676.Vout3Mult * (CSng(Buck3STBYVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB3BwriteBox.Text, 16) And DACClearMask
-        If newvalue < 16 Then
-            DVB3BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        Dim RegisterValue As Byte
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB3BwriteBox.Text, 16) And DACClearMask
+        If RegisterValue < 16 Then
+            DVB3BwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB3BwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB3BwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
     End Sub
     'Buck4
@@ -385,17 +385,17 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck4NormDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
-        mynewvalue = 31 - value
-        Buck4NORMVrefBox.Text = mynewvalue * DACstep + DACminV
+        Dim DACcode As Integer
+        DACcode = 31 - value
+        Buck4NORMVrefBox.Text = DACcode * DACstep + DACminV
         Buck4NORMSetBox.Text = Math.Round(ResistorValues3676.Vout4Mult * (CSng(Buck4NORMVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB4AwriteBox.Text, 16) And DACClearMask
-        If newvalue < 16 Then
-            DVB4AwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        Dim RegisterValue As Byte
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB4AwriteBox.Text, 16) And DACClearMask
+        If RegisterValue < 16 Then
+            DVB4AwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB4AwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB4AwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
     End Sub
 
@@ -405,17 +405,17 @@ Partial Public Class D3676
         End If
     End Sub
     Private Sub Buck4STBYDACslider_Change(ByVal value As Integer)
-        Dim mynewvalue As Integer
-        mynewvalue = 31 - value
-        Buck4STBYVrefBox.Text = mynewvalue * DACstep + DACminV
+        Dim DACcode As Integer
+        DACcode = 31 - value
+        Buck4STBYVrefBox.Text = DACcode * DACstep + DACminV
         Buck4STBYSetBox.Text = Math.Round(ResistorValues3676.Vout4Mult * (CSng(Buck4STBYVrefBox.Text) / 1000), _
                                           3)
-        Dim newvalue As Byte
-        newvalue = mynewvalue And DACCodeMask Or Convert.ToByte(DVB4BwriteBox.Text, 16) And DACClearMask
-        If newvalue < 16 Then
-            DVB4BwriteBox.Text = "0" & Convert.ToString(newvalue, 16)
+        Dim RegisterValue As Byte
+        RegisterValue = DACcode And DACCodeMask Or Convert.ToByte(DVB4BwriteBox.Text, 16) And DACClearMask
+        If RegisterValue < 16 Then
+            DVB4BwriteBox.Text = "0" & Convert.ToString(RegisterValue, 16)
         Else
-            DVB4BwriteBox.Text = Convert.ToString(newvalue, 16)
+            DVB4BwriteBox.Text = Convert.ToString(RegisterValue, 16)
         End If
     End Sub
 

@@ -211,8 +211,8 @@ Partial Class Sequencingform
     End Sub
 
     Private Sub ButtonB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB1.CheckedChanged
-        Dim tempstring As String
-        Dim tempbyte2 As Byte
+        Dim CurrentlyOnString As String
+        Dim RailRegister As Byte
         If ButtonB1.Checked = True Then
             ButtonB1.BackColor = Color.Green
             ButtonB1.Text = "Buck 1 is enabled"
@@ -226,36 +226,36 @@ Partial Class Sequencingform
         End If
         ' Bit 7 (&H80) of the Buck 1 write register is its enable bit; the other seven bits are
         ' kept. For example "3A" turned on becomes &HBA, and "BA" turned off becomes &H3A.
-        tempbyte2 = Convert.ToByte(D3676.BUCK1writeBox.Text, 16)
+        RailRegister = Convert.ToByte(D3676.BUCK1writeBox.Text, 16)
         If ButtonB1.Checked Then
-            tempbyte2 = tempbyte2 Or BuckEnable
+            RailRegister = RailRegister Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And BuckDisable
+            RailRegister = RailRegister And BuckDisable
         End If
         ' Pad to two hex digits so the box always holds a full byte, e.g. &H85 with bit 7 cleared
         ' is 5, written "05".
-        If tempbyte2 < 16 Then
-            D3676.BUCK1writeBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
+        If RailRegister < 16 Then
+            D3676.BUCK1writeBox.Text = "0" & Convert.ToString(RailRegister, 16).ToUpper
         Else
-            D3676.BUCK1writeBox.Text = Convert.ToString(tempbyte2, 16).ToUpper
+            D3676.BUCK1writeBox.Text = Convert.ToString(RailRegister, 16).ToUpper
         End If
         ' With auto-update on, only the write box text changes and nothing goes to the board.
         If D3676.checkAutoUpdateCommand.Checked = False Then
             ' The whole CurrentlyOn byte is sent, not just this rail's bit. It is padded to two
             ' hex digits, e.g. 5 becomes "05" and &H13 becomes "13".
             If CurrentlyOn < 16 Then
-                tempstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
             Else
-                tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
 
     Private Sub ButtonB2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB2.CheckedChanged
-        Dim tempstring As String
-        Dim tempbyte2 As Byte
+        Dim CurrentlyOnString As String
+        Dim RailRegister As Byte
         If ButtonB2.Checked = True Then
             ButtonB2.BackColor = Color.Green
             ButtonB2.Text = "Buck 2 is enabled"
@@ -267,31 +267,31 @@ Partial Class Sequencingform
             CurrentlyOn = CurrentlyOn And B2Off
         End If
         ' Same as Buck 1: bit 7 of BUCK2 is the enable bit, and the low seven bits are kept.
-        tempbyte2 = Convert.ToByte(D3676.BUCK2writeBox.Text, 16)
+        RailRegister = Convert.ToByte(D3676.BUCK2writeBox.Text, 16)
         If ButtonB2.Checked Then
-            tempbyte2 = tempbyte2 Or BuckEnable
+            RailRegister = RailRegister Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And BuckDisable
+            RailRegister = RailRegister And BuckDisable
         End If
-        If tempbyte2 < 16 Then
-            D3676.BUCK2writeBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
+        If RailRegister < 16 Then
+            D3676.BUCK2writeBox.Text = "0" & Convert.ToString(RailRegister, 16).ToUpper
         Else
-            D3676.BUCK2writeBox.Text = Convert.ToString(tempbyte2, 16).ToUpper
+            D3676.BUCK2writeBox.Text = Convert.ToString(RailRegister, 16).ToUpper
         End If
         If D3676.checkAutoUpdateCommand.Checked = False Then
             If CurrentlyOn < 16 Then
-                tempstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
             Else
-                tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
 
     Private Sub ButtonB3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB3.CheckedChanged
-        Dim tempstring As String
-        Dim tempbyte2 As Byte
+        Dim CurrentlyOnString As String
+        Dim RailRegister As Byte
         If ButtonB3.Checked = True Then
             ButtonB3.BackColor = Color.Green
             ButtonB3.Text = "Buck 3 is enabled"
@@ -303,31 +303,31 @@ Partial Class Sequencingform
             CurrentlyOn = CurrentlyOn And B3Off
         End If
         ' Bit 7 of BUCK3 is the enable bit; the other bits pass through.
-        tempbyte2 = Convert.ToByte(D3676.BUCK3writeBox.Text, 16)
+        RailRegister = Convert.ToByte(D3676.BUCK3writeBox.Text, 16)
         If ButtonB3.Checked Then
-            tempbyte2 = tempbyte2 Or BuckEnable
+            RailRegister = RailRegister Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And BuckDisable
+            RailRegister = RailRegister And BuckDisable
         End If
-        If tempbyte2 < 16 Then
-            D3676.BUCK3writeBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
+        If RailRegister < 16 Then
+            D3676.BUCK3writeBox.Text = "0" & Convert.ToString(RailRegister, 16).ToUpper
         Else
-            D3676.BUCK3writeBox.Text = Convert.ToString(tempbyte2, 16).ToUpper
+            D3676.BUCK3writeBox.Text = Convert.ToString(RailRegister, 16).ToUpper
         End If
         If D3676.checkAutoUpdateCommand.Checked = False Then
             If CurrentlyOn < 16 Then
-                tempstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
             Else
-                tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
 
     Private Sub ButtonB4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB4.CheckedChanged
-        Dim tempstring As String
-        Dim tempbyte2 As Byte
+        Dim CurrentlyOnString As String
+        Dim RailRegister As Byte
         If ButtonB4.Checked = True Then
             ButtonB4.BackColor = Color.Green
             ButtonB4.Text = "Buck 4 is enabled"
@@ -339,31 +339,31 @@ Partial Class Sequencingform
             CurrentlyOn = CurrentlyOn And B4Off
         End If
         ' Bit 7 of BUCK4 is the enable bit; the other bits pass through.
-        tempbyte2 = Convert.ToByte(D3676.BUCK4writeBox.Text, 16)
+        RailRegister = Convert.ToByte(D3676.BUCK4writeBox.Text, 16)
         If ButtonB4.Checked Then
-            tempbyte2 = tempbyte2 Or BuckEnable
+            RailRegister = RailRegister Or BuckEnable
         Else
-            tempbyte2 = tempbyte2 And BuckDisable
+            RailRegister = RailRegister And BuckDisable
         End If
-        If tempbyte2 < 16 Then
-            D3676.BUCK4writeBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
+        If RailRegister < 16 Then
+            D3676.BUCK4writeBox.Text = "0" & Convert.ToString(RailRegister, 16).ToUpper
         Else
-            D3676.BUCK4writeBox.Text = Convert.ToString(tempbyte2, 16).ToUpper
+            D3676.BUCK4writeBox.Text = Convert.ToString(RailRegister, 16).ToUpper
         End If
         If D3676.checkAutoUpdateCommand.Checked = False Then
             If CurrentlyOn < 16 Then
-                tempstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
             Else
-                tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
 
     Private Sub ButtonLDO2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLDO2.CheckedChanged
-        Dim tempstring As String
-        Dim tempbyte2 As Byte
+        Dim CurrentlyOnString As String
+        Dim RailRegister As Byte
         If ButtonLDO2.Checked = True Then
             ButtonLDO2.BackColor = Color.Green
             ButtonLDO2.Text = "LDO2 is enabled"
@@ -377,31 +377,31 @@ Partial Class Sequencingform
         End If
         ' LDO2's enable is bit 2 (&H4) of the LDOA register. LDO3 uses bit 5 of the same register,
         ' so this read-modify-write keeps LDO3's bit as it is.
-        tempbyte2 = Convert.ToByte(D3676.LDOAwriteBox.Text, 16)
+        RailRegister = Convert.ToByte(D3676.LDOAwriteBox.Text, 16)
         If ButtonLDO2.Checked Then
-            tempbyte2 = tempbyte2 Or LDO24Enable
+            RailRegister = RailRegister Or LDO24Enable
         Else
-            tempbyte2 = tempbyte2 And LDO24Disable
+            RailRegister = RailRegister And LDO24Disable
         End If
-        If tempbyte2 < 16 Then
-            D3676.LDOAwriteBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
+        If RailRegister < 16 Then
+            D3676.LDOAwriteBox.Text = "0" & Convert.ToString(RailRegister, 16).ToUpper
         Else
-            D3676.LDOAwriteBox.Text = Convert.ToString(tempbyte2, 16).ToUpper
+            D3676.LDOAwriteBox.Text = Convert.ToString(RailRegister, 16).ToUpper
         End If
         If D3676.checkAutoUpdateCommand.Checked = False Then
             If CurrentlyOn < 16 Then
-                tempstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
             Else
-                tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
 
     Private Sub ButtonLDO3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLDO3.CheckedChanged
-        Dim tempstring As String
-        Dim tempbyte2 As Byte
+        Dim CurrentlyOnString As String
+        Dim RailRegister As Byte
         If ButtonLDO3.Checked = True Then
             ButtonLDO3.BackColor = Color.Green
             ButtonLDO3.Text = "LDO3 is enabled"
@@ -414,31 +414,31 @@ Partial Class Sequencingform
         End If
         ' LDO3's enable is bit 5 (&H20) of LDOA, shared with LDO2's bit 2. Reading the box fresh
         ' keeps whatever LDO2 last wrote. For example "04" turned on becomes &H24.
-        tempbyte2 = Convert.ToByte(D3676.LDOAwriteBox.Text, 16)
+        RailRegister = Convert.ToByte(D3676.LDOAwriteBox.Text, 16)
         If ButtonLDO3.Checked Then
-            tempbyte2 = tempbyte2 Or LDO3Enable
+            RailRegister = RailRegister Or LDO3Enable
         Else
-            tempbyte2 = tempbyte2 And LDO3Disable
+            RailRegister = RailRegister And LDO3Disable
         End If
-        If tempbyte2 < 16 Then
-            D3676.LDOAwriteBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
+        If RailRegister < 16 Then
+            D3676.LDOAwriteBox.Text = "0" & Convert.ToString(RailRegister, 16).ToUpper
         Else
-            D3676.LDOAwriteBox.Text = Convert.ToString(tempbyte2, 16).ToUpper
+            D3676.LDOAwriteBox.Text = Convert.ToString(RailRegister, 16).ToUpper
         End If
         If D3676.checkAutoUpdateCommand.Checked = False Then
             If CurrentlyOn < 16 Then
-                tempstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
             Else
-                tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
 
     Private Sub ButtonLDO4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLDO4.CheckedChanged
-        Dim tempstring As String
-        Dim tempbyte2 As Byte
+        Dim CurrentlyOnString As String
+        Dim RailRegister As Byte
         If ButtonLDO4.Checked = True Then
             ButtonLDO4.BackColor = Color.Green
             ButtonLDO4.Text = "LDO4 is enabled"
@@ -451,24 +451,24 @@ Partial Class Sequencingform
             CurrentlyOn = CurrentlyOn And LDO4Off
         End If
         ' LDO4's enable is bit 2 (&H4) of the LDOB register, not LDOA.
-        tempbyte2 = Convert.ToByte(D3676.LDOBwriteBox.Text, 16)
+        RailRegister = Convert.ToByte(D3676.LDOBwriteBox.Text, 16)
         If ButtonLDO4.Checked Then
-            tempbyte2 = tempbyte2 Or LDO24Enable
+            RailRegister = RailRegister Or LDO24Enable
         Else
-            tempbyte2 = tempbyte2 And LDO24Disable
+            RailRegister = RailRegister And LDO24Disable
         End If
-        If tempbyte2 < 16 Then
-            D3676.LDOBwriteBox.Text = "0" & Convert.ToString(tempbyte2, 16).ToUpper
+        If RailRegister < 16 Then
+            D3676.LDOBwriteBox.Text = "0" & Convert.ToString(RailRegister, 16).ToUpper
         Else
-            D3676.LDOBwriteBox.Text = Convert.ToString(tempbyte2, 16).ToUpper
+            D3676.LDOBwriteBox.Text = Convert.ToString(RailRegister, 16).ToUpper
         End If
         If D3676.checkAutoUpdateCommand.Checked = False Then
             If CurrentlyOn < 16 Then
-                tempstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
             Else
-                tempstring = Convert.ToString(CurrentlyOn, 16).ToUpper
+                CurrentlyOnString = Convert.ToString(CurrentlyOn, 16).ToUpper
             End If
-            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & tempstring & "pZ")
+            D3676.DC590B.FTDIsend("sS" & D3676.WritePICAddr & "S" & D3676.PICRegulatorsOnOff & "S" & CurrentlyOnString & "pZ")
             D3676.TestFTDIStatus(1)
         End If
     End Sub
